@@ -1,0 +1,50 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RightClickMenuMappedAttr_EditRules As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EditLookupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditAttributeRulesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MSDNOnlineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CRM30WebservceClassesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CRM30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZalnozaOnlineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonNewImp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonNewExp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonAddAttr As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonDelAttr As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonEditRel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonEditRules As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonNewProj As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonOpenProj As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton1BulkWiz As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonDepWiz As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonNewExpMain As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonNewImpMan As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AddAttributeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveAttributeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RegisterMVS610MIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddCustomAttributeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditAttributeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RightClickMenuHelpBrowser As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents BackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ForwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenInWebbrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LblAttrDesc As System.Windows.Forms.Label
+    Friend WithEvents LblAttrName As System.Windows.Forms.Label
+    Friend WithEvents Quickstart As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MicrosoftCRM40StartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MicrosoftCRM40WebserviceClassesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pic As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents EntityId As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EntityName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents lookupObjType As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LookupEntityName As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
