@@ -296,6 +296,17 @@ Public Class clsEntity
             myDataType = dataType
             myDataTypeSize = size
         End Sub
+        Friend Sub SetLookup(ByVal lookup As LookupInfo)
+            myLookup = lookup
+        End Sub
+        Friend Sub AddRule(ByVal rule As Rule)
+            Dim key As Integer = 0
+            If Not IsNothing(myRules) Then
+                key = myRules.Length
+            End If
+            ReDim Preserve myRules(key)
+            myRules(key) = rule
+        End Sub
     End Class
 
     Public Class clsTargetAttribute
@@ -713,6 +724,33 @@ Public Class clsEntity
 
     Friend Sub AddCheckExistansSQL(ByVal sql As String)
         myCheckExistansSQL = sql
+    End Sub
+    Friend Sub SetSourceSQL(ByVal sql As String, ByVal matchDateField As String, ByVal keys() As PrimaryKey)
+        mySourceSQL = sql
+        myMatchDateField = matchDateField
+        myKeys = keys
+    End Sub
+    Friend Sub AddRule(ByVal rule As Rule)
+        Dim key As Integer = 0
+        If Not IsNothing(myRules) Then
+            key = myRules.Length
+        End If
+        ReDim Preserve myRules(key)
+        myRules(key) = rule
+    End Sub
+    Friend Sub AddLookup(ByVal lookup As Lookup)
+        Dim key As Integer = 0
+        If Not IsNothing(myLookups) Then
+            key = myLookups.Length
+        End If
+        ReDim Preserve myLookups(key)
+        myLookups(key) = lookup
+    End Sub
+    Friend Sub SetWS(ByVal type As String, ByVal ws As Webservice)
+        Select Case type.ToLower
+            Case "insert" : myWSInsert = ws
+            Case "update" : myWSUpdate = ws
+        End Select
     End Sub
 
     ''' <summary>

@@ -380,11 +380,11 @@ Public Class clsXMLClassHandler
 
                         dR(DirectCast(Att, clsEntity.clsAttribute).Name) = dtblFound.Rows(0)(0)
                         ' An "iu" row exists in both the insert and update tables under the same
-                        ' __QuickBixID. Rows.Find needs the primary key set, and the resolved key
+                        ' __ZalnozaID. Rows.Find needs the primary key set, and the resolved key
                         ' is copied to the update twin as well.
                         If Att.Mode.ToLower = "iu" Then
-                            Me.dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").PrimaryKey = New DataColumn() {dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").Columns("__QuickBixID")}
-                            Dim _dR As DataRow = dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").Rows.Find(New Object() {dR("__QuickBixID")})
+                            Me.dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").PrimaryKey = New DataColumn() {dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").Columns("__ZalnozaID")}
+                            Dim _dR As DataRow = dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").Rows.Find(New Object() {dR("__ZalnozaID")})
                             _dR(DirectCast(Att, clsEntity.clsAttribute).Name) = dtblFound.Rows(0)(0)
                         End If
                         validate = False
@@ -400,8 +400,8 @@ Public Class clsXMLClassHandler
                                 ' "iu" also its twin in the update table.
                                 Me.myXML.WriteToErrorLogg(iEx.Message & " This object was skipped.", dR)
                                 If Att.Mode.ToLower = "iu" Then
-                                    Me.dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").PrimaryKey = New DataColumn() {dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").Columns("__QuickBixID")}
-                                    Dim _dR As DataRow = dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").Rows.Find(New Object() {dR("__QuickBixID")})
+                                    Me.dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").PrimaryKey = New DataColumn() {dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").Columns("__ZalnozaID")}
+                                    Dim _dR As DataRow = dsMappedData.Tables(myCurrentXmlClass.Name & "." & ent.Name & "_update").Rows.Find(New Object() {dR("__ZalnozaID")})
                                     _dR.Delete()
                                 End If
                                 dR.Delete()
@@ -642,9 +642,9 @@ Public Class clsXMLClassHandler
                 Dim tmpTable As DataTable
                 If Not IsNothing(dtbl) Then
                     dtbl.TableName = ClassName & "." & ent.Name & "_insert"
-                    ' The source query must return a __quickbixid column. It becomes the primary
+                    ' The connector adds a __ZalnozaID column to the result. It becomes the primary
                     ' key that links source rows, mapped rows and the insert/update twins.
-                    dtbl.PrimaryKey = New DataColumn() {dtbl.Columns("__quickbixid")}
+                    dtbl.PrimaryKey = New DataColumn() {dtbl.Columns("__ZalnozaID")}
                     Me.dsSourceData.Tables.Add(dtbl)
                     tmpTable = Me.CreateTableForEntity(ClassName, ent, "i")
                     tmpTable.TableName &= "_Insert"
@@ -667,7 +667,7 @@ Public Class clsXMLClassHandler
 
                 If Not IsNothing(dtbl) Then
                     dtbl.TableName = ClassName & "." & ent.Name & "_Update"
-                    dtbl.PrimaryKey = New DataColumn() {dtbl.Columns("__quickbixid")}
+                    dtbl.PrimaryKey = New DataColumn() {dtbl.Columns("__ZalnozaID")}
                     Me.dsSourceData.Tables.Add(dtbl)
                     tmpTable = Me.CreateTableForEntity(ClassName, ent, "u")
                     tmpTable.TableName &= "_Update"
@@ -685,12 +685,12 @@ Public Class clsXMLClassHandler
 
     ''' <summary>
     ''' mode "i" or "u" selects attributes whose Mode contains it, so "iu" attributes get a column
-    ''' in both tables. Every column except __QuickBixID is a string. Lookup-type attributes get an
+    ''' in both tables. Every column except __ZalnozaID is a string. Lookup-type attributes get an
     ''' extra QBX_LookupData_ column for the unresolved value.
     ''' </summary>
     Private Function CreateTableForEntity(ByVal className As String, ByRef entity As clsEntity, ByVal mode As String) As DataTable
         Dim dtbl As New DataTable(className & "." & entity.Name)
-        Dim dCol As New DataColumn("__QuickBixID", GetType(Int32))
+        Dim dCol As New DataColumn("__ZalnozaID", GetType(Int32))
         dtbl.Columns.Add(dCol)
         For Each eTar As clsEntity.clsTargetAttribute In entity.TargetAttributes
             If eTar.Mode.Contains(mode) Then
