@@ -10,7 +10,7 @@ DBUSER=${ODBC_USER:-integration}
 DBPWD=${ODBC_PWD:-integration}
 
 pg_lsclusters -h | while read -r ver name rest; do
-    pg_ctlcluster "$ver" "$name" start 2>/dev/null || true
+    pg_ctlcluster "$ver" "$name" start >/dev/null 2>&1 || true
 done
 PORT=$(pg_lsclusters -h | awk 'NR==1 {print $3}')
 

@@ -13,7 +13,7 @@ Public Class clsODBCEnd
     Private da As Data.Odbc.OdbcDataAdapter
     Private myODBC As String = Nothing
     Private myXML As clsXMLParser
-    Private myDecimalFomat As Char
+    Private myDecimalFomat As Char = "."
 
 
     Private Sub New()
@@ -123,7 +123,7 @@ Public Class clsODBCEnd
                                 strInfoInsert = rule.Action
                             Case "yes"
                                 strInfoUpdate = rule.Action
-                            Case "multiple"
+                            Case "multi"
                                 strInfoNoConflict = rule.Action
                         End Select
                     End If
@@ -272,7 +272,7 @@ Public Class clsODBCEnd
                                 Dim th As New Exception("Conflict rule for " & ent.Name & " skipped object.", New Exception("stop_execution"))
                                 myXML.WriteToErrorLogg(th.Message, dr)
                                 recordOK = True
-                                dr.Delete()
+                                onlyDeleteAtUpdate = True
                         End Select
                     End If
                     If recordOK AndAlso Not IsNothing(dtUpdate) Then

@@ -18,7 +18,7 @@ Partial Public Class FormMain
     Public myProject As New clsMappingProject
     Dim mySysDef As New ClsSysDefinitions
     Dim MsCrmMetadata As New MsCrmMetadataService.MetadataService
-    Dim MsCrm As New MsCrmService.CrmService
+    Dim MsCrm As New CRM_crm99.CrmService
     Dim QuickstartShown As Boolean = False
     Dim myPropTableMain As New Flobbster.Windows.Forms.PropertyTable
     Dim myPropTableExt As New Flobbster.Windows.Forms.PropertyTable

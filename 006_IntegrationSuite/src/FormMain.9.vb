@@ -627,15 +627,15 @@ Partial Public Class FormMain
         ' myProject.
         Me.SaveProject(False)
         Try
-            Dim crm As New MsCrmService.CrmService
+            Dim crm As New CRM_crm99.CrmService
             crm.Url = Me.myProject.getConnectionParameter("main", "webservice")
             ' DefaultCredentials sends the identity of the user running the tool; no stored
             ' username or password is used for the web services.
             crm.Credentials = CredentialCache.DefaultCredentials
             crm.PreAuthenticate = True
 
-            Dim whoAmI As MsCrmService.WhoAmIResponse
-            Dim whoAmIRequest As New MsCrmService.WhoAmIRequest
+            Dim whoAmI As CRM_crm99.WhoAmIResponse
+            Dim whoAmIRequest As New CRM_crm99.WhoAmIRequest
 
             ' WhoAmI is a small request that proves the web service is reachable and accepts the
             ' current Windows credentials.

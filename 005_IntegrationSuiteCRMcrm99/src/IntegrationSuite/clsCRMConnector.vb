@@ -15,8 +15,8 @@ Public Class clsCRMConnector
   Private myMetaWS As String = Nothing
   Private myTimeSync As DateTime
   Private myLastSync As String = Nothing
-  Private mdService As IntegrationSuite.crm99.MetadataService
-  Private md As IntegrationSuite.crm99.Metadata
+  Private mdService As IntegrationSuite.MsCrmMetadataService.MetadataService
+  Private md As IntegrationSuite.MsCrmMetadataService.Metadata
   Private myClassType As clsXMLParser.ClassType
   Public Event TransferedOK(ByVal entityName As String, ByVal bolIsInserted As Boolean)
   Private myXML As clsXMLParser
@@ -579,13 +579,13 @@ Public Class clsCRMConnector
   End Function
   Public Function getPickList(ByVal entity As String, ByVal schema As String, ByVal value As String) As Integer
     Dim retValue As Integer = 0
-    Dim myMetaService As New crm99.MetadataService
+    Dim myMetaService As New MsCrmMetadataService.MetadataService
     myMetaService.Url = myMetaWS
     myMetaService.Credentials = System.Net.CredentialCache.DefaultCredentials
     myMetaService.PreAuthenticate = True
-    Dim attrCollection As crm99.AttributeMetadata = myMetaService.RetrieveAttributeMetadata(entity, schema)
-    Dim mainVariable As crm99.PicklistAttributeMetadata = CType(attrCollection, crm99.PicklistAttributeMetadata)
-    For Each xCase As Global.IntegrationSuite.crm99.Option In mainVariable.Options
+    Dim attrCollection As MsCrmMetadataService.AttributeMetadata = myMetaService.RetrieveAttributeMetadata(entity, schema)
+    Dim mainVariable As MsCrmMetadataService.PicklistAttributeMetadata = CType(attrCollection, MsCrmMetadataService.PicklistAttributeMetadata)
+    For Each xCase As Global.IntegrationSuite.MsCrmMetadataService.Option In mainVariable.Options
       If xCase.Description.Trim.ToLower = value.Trim.ToLower Then
         retValue = xCase.OptionValue
         Exit For
