@@ -8,7 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-' The entity types the Target* classes carry. Only account.name is read by a caller.
+' The entity types the Target* classes carry. Only account.name is set by a caller.
 
 <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.microsoft.com/crm/2006/WebServices")>  _
 Public Class account

@@ -245,7 +245,7 @@ Public Class DecimalAttributeMetadata
     Private maxValueField As Decimal
     Private minValueField As Decimal
     Private precisionField As Integer
-    Private defaultValueField As System.Nullable(Of Decimal)
+    Private defaultValueField As Decimal
     
     Public Property MaxValue() As Decimal
         Get
@@ -274,8 +274,7 @@ Public Class DecimalAttributeMetadata
         End Set
     End Property
     
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-    Public Property DefaultValue() As System.Nullable(Of Decimal)
+    Public Property DefaultValue() As Decimal
         Get
             Return Me.defaultValueField
         End Get
@@ -297,7 +296,7 @@ Public Class FloatAttributeMetadata
     Private maxValueField As Double
     Private minValueField As Double
     Private precisionField As Integer
-    Private defaultValueField As System.Nullable(Of Double)
+    Private defaultValueField As Double
     
     Public Property MaxValue() As Double
         Get
@@ -326,8 +325,7 @@ Public Class FloatAttributeMetadata
         End Set
     End Property
     
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-    Public Property DefaultValue() As System.Nullable(Of Double)
+    Public Property DefaultValue() As Double
         Get
             Return Me.defaultValueField
         End Get
@@ -348,7 +346,7 @@ Public Class IntegerAttributeMetadata
     
     Private maxValueField As Integer
     Private minValueField As Integer
-    Private defaultValueField As System.Nullable(Of Integer)
+    Private defaultValueField As Integer
     
     Public Property MaxValue() As Integer
         Get
@@ -368,8 +366,7 @@ Public Class IntegerAttributeMetadata
         End Set
     End Property
     
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-    Public Property DefaultValue() As System.Nullable(Of Integer)
+    Public Property DefaultValue() As Integer
         Get
             Return Me.defaultValueField
         End Get
@@ -389,7 +386,7 @@ Public Class MoneyAttributeMetadata
     Inherits AttributeMetadata
     
     Private precisionField As Integer
-    Private defaultValueField As System.Nullable(Of Decimal)
+    Private defaultValueField As Decimal
     
     Public Property Precision() As Integer
         Get
@@ -400,8 +397,7 @@ Public Class MoneyAttributeMetadata
         End Set
     End Property
     
-    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-    Public Property DefaultValue() As System.Nullable(Of Decimal)
+    Public Property DefaultValue() As Decimal
         Get
             Return Me.defaultValueField
         End Get

@@ -49,16 +49,16 @@ Public Class ClsSysDefinitions
     Public Function getFilePath(ByVal fullFileName As String)
         ' With no backslash, LastIndexOf gives -1, so the path is empty and getFileName returns
         ' the whole string.
-        Return fullFileName.Substring(0, fullFileName.LastIndexOf("\") + 1)
+        Return fullFileName.Substring(0, fullFileName.LastIndexOfAny("\/".ToCharArray) + 1)
     End Function
 
     Public Function getFileName(ByVal fullFileName As String)
-        Return fullFileName.Substring(fullFileName.LastIndexOf("\") + 1)
+        Return fullFileName.Substring(fullFileName.LastIndexOfAny("\/".ToCharArray) + 1)
     End Function
     Public Function getSysPath() As String
         Dim path As String = Application.ExecutablePath.ToString()
         ' Keeps the trailing backslash, so template names append directly.
-        Return path.Substring(0, path.LastIndexOf("\") + 1)
+        Return path.Substring(0, path.LastIndexOfAny("\/".ToCharArray) + 1)
     End Function
 
 End Class

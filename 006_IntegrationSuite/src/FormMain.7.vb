@@ -219,7 +219,7 @@ Partial Public Class FormMain
             SaveSettings()
             ' A path still equal to getSysPath marks a project created by NewProject and never
             ' given a location, so the user is asked for one.
-            If IntegrationSuite.myProject.XmlFilePath = myProject.getSysPath Then
+            If myProject.XmlFilePath = myProject.getSysPath Then
                 SaveAsProject()
             Else
                 myProject.XmlFile_Save()
@@ -244,8 +244,8 @@ Partial Public Class FormMain
             SaveFileDialogProject.FileName = TextBoxProjectName.Text & ".xml"
             If SaveFileDialogProject.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If SaveFileDialogProject.ValidateNames Then
-                    IntegrationSuite.myProject.XmlFilePath = SaveFileDialogProject.FileName.Substring(0, SaveFileDialogProject.FileName.LastIndexOf("\"))
-                    IntegrationSuite.myProject.XmlFileName = SaveFileDialogProject.FileName.Substring(SaveFileDialogProject.FileName.LastIndexOf("\") + 1)
+                    myProject.XmlFilePath = SaveFileDialogProject.FileName.Substring(0, SaveFileDialogProject.FileName.LastIndexOfAny("\/".ToCharArray))
+                    myProject.XmlFileName = SaveFileDialogProject.FileName.Substring(SaveFileDialogProject.FileName.LastIndexOfAny("\/".ToCharArray) + 1)
                     myProject.XmlFile_Save()
                     BtnSaveProject.Enabled = True
                     SaveToolStripMenuItem.Enabled = True
@@ -325,7 +325,7 @@ Partial Public Class FormMain
             SaveFileDialogProject.FileName = myProject.XmlFilePath & "NewProject" & myFileCounter & ".xml"
             myFileCounter = myFileCounter + 1
         End While
-        myProject.XmlFileName = SaveFileDialogProject.FileName.Substring((SaveFileDialogProject.FileName.LastIndexOf("\") + 1))
+        myProject.XmlFileName = SaveFileDialogProject.FileName.Substring((SaveFileDialogProject.FileName.LastIndexOfAny("\/".ToCharArray) + 1))
         SaveFileDialogProject.Dispose()
 
         '

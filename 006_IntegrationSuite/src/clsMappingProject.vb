@@ -161,7 +161,7 @@ Public Class clsMappingProject
             ' Guarantees a trailing backslash so path and file name can be joined with &.
             ' "C:\maps" becomes "C:\maps\", and "C:\maps\" is kept. "" stays "" because
             ' LastIndexOf gives -1, which equals Length - 1.
-            If Not myXmlFilePath.LastIndexOf("\") = myXmlFilePath.Length - 1 Then
+            If Not myXmlFilePath.LastIndexOfAny("\/".ToCharArray) = myXmlFilePath.Length - 1 Then
                 myXmlFilePath &= "\"
             End If
 
@@ -206,6 +206,18 @@ Public Class clsMappingProject
             ' returning.
             myTempXmlFile.Load(XmlFilePath & TempXmlFileName)
             Return myTempXmlFile
+        End Get
+    End Property
+    ''' <summary>
+    ''' What the main form's licence check returns for this project; "" when the check fails.
+    ''' </summary>
+    Public ReadOnly Property LicenseKey() As String
+        Get
+            Try
+                Return FormMain.BusinessUnitValidator(Me)
+            Catch ex As Exception
+                Return ""
+            End Try
         End Get
     End Property
 #End Region
@@ -678,17 +690,17 @@ Public Class clsMappingProject
     ''' the result is "".
     ''' </summary>
     Public Function getFilePath(ByVal fullFileName As String)
-        Return fullFileName.Substring(0, fullFileName.LastIndexOf("\") + 1)
+        Return fullFileName.Substring(0, fullFileName.LastIndexOfAny("\/".ToCharArray) + 1)
     End Function
     Public Function getFileName(ByVal fullFileName As String)
-        Return fullFileName.Substring(fullFileName.LastIndexOf("\") + 1)
+        Return fullFileName.Substring(fullFileName.LastIndexOfAny("\/".ToCharArray) + 1)
     End Function
     ''' <summary>
     ''' Folder of the running executable, with a trailing backslash.
     ''' </summary>
     Public Function getSysPath() As String
         Dim myPath As String = System.Windows.Forms.Application.ExecutablePath.ToString
-        Return myPath.Substring(0, myPath.LastIndexOf("\") + 1)
+        Return myPath.Substring(0, myPath.LastIndexOfAny("\/".ToCharArray) + 1)
     End Function
 #End Region
 

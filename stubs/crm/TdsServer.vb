@@ -1,7 +1,6 @@
 ' Stand-in for the CRM 4.0 server's SQL Server, which can't be had here: answers the TDS protocol
-' on 127.0.0.1 (PRELOGIN, LOGIN7 with Integrated security, SQL batches) and runs each batch on the
-' PostgreSQL store through ODBC. The Kerberos ticket in LOGIN7 is not checked.
-Imports System.Numerics
+' on 127.0.0.1 (PRELOGIN, LOGIN7 with Integrated security, SQL batches, sp_executesql) and runs
+' each statement on the PostgreSQL store through ODBC. The Kerberos ticket in LOGIN7 is not checked.
 
 Public Class TdsServer
 
@@ -46,14 +45,17 @@ Public Class TdsServer
                             w.Write(New Byte() {1, myBody(7), myBody(6), myBody(5), myBody(4)})
                             WriteBText(w, "CRM stand-in")
                             w.Write(New Byte() {9, 0, &HF, &HA0})
+                            w.Write(New Byte() {&HE3, 8, 0, 7, 5, 9, 4, &HD0, 0, &H34, 0}) ' ENVCHANGE collation
                             WriteDone(w, 0, 0)
                         Case &H1 ' SQL batch after its ALL_HEADERS
                             Dim myHeaders As Integer = BitConverter.ToInt32(myBody, 0)
                             RunBatch(w, myDb, Encoding.Unicode.GetString(myBody, myHeaders, myBody.Length - myHeaders))
+                        Case &H3 ' RPC: sp_executesql with nvarchar parameters (SqlConnection.GetSchema)
+                            RunBatch(w, myDb, ReadExecuteSql(myBody))
                         Case &H6 ' attention
                             WriteDone(w, &H20, 0)
                         Case Else
-                            WriteError(w, "The CRM stand-in answers SQL batches only (TDS message type " & myType & ").")
+                            WriteError(w, "The CRM stand-in does not answer TDS message type " & myType & ".")
                     End Select
                     Send(myStream, DirectCast(w.BaseStream, MemoryStream).ToArray())
                     myBody = ReadMessage(myStream, myType)
@@ -71,6 +73,10 @@ Public Class TdsServer
     ''' </summary>
     Private Sub RunBatch(ByVal w As BinaryWriter, ByVal db As OdbcConnection, ByVal sql As String)
         Console.WriteLine("SQL: " & sql)
+        If sql Is Nothing Then
+            WriteError(w, "The CRM stand-in answers SQL batches and sp_executesql with nvarchar parameters only.")
+            Return
+        End If
         Dim mySchemaOnly As Boolean = Regex.IsMatch(sql, "\bSET\s+FMTONLY\s+ON\b", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "\bSET\s+(FMTONLY|NO_BROWSETABLE)\s+(ON|OFF)\s*;?", "", RegexOptions.IgnoreCase).Trim()
         Dim myTop As Match = Regex.Match(sql, "^select\s+top\s+(\d+)\s", RegexOptions.IgnoreCase)
@@ -142,6 +148,36 @@ Public Class TdsServer
             WriteError(w, ex.Message)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The statement of an sp_executesql call with its nvarchar parameters put in as literals, or
+    ''' Nothing for another call.
+    ''' </summary>
+    Private Shared Function ReadExecuteSql(ByVal body As Byte()) As String
+        Dim p As Integer = BitConverter.ToInt32(body, 0)
+        If BitConverter.ToInt32(body, p) <> &HAFFFF Then Return Nothing
+        p += 6
+        Dim myNames As New List(Of String), myValues As New List(Of String)
+        Do While p < body.Length
+            myNames.Add(Encoding.Unicode.GetString(body, p + 1, 2 * body(p)))
+            p += 2 + 2 * body(p)
+            If body(p) <> &HE7 Or BitConverter.ToUInt16(body, p + 1) = &HFFFF Then Return Nothing
+            Dim myLength As Integer = BitConverter.ToUInt16(body, p + 8)
+            p += 10
+            If myLength = &HFFFF Then
+                myValues.Add(Nothing)
+            Else
+                myValues.Add(Encoding.Unicode.GetString(body, p, myLength))
+                p += myLength
+            End If
+        Loop
+        Dim mySql As String = myValues(0)
+        For i As Integer = 2 To myNames.Count - 1
+            Dim myLiteral As String = If(myValues(i) Is Nothing, "NULL", "'" & myValues(i).Replace("'", "''") & "'")
+            mySql = Regex.Replace(mySql, Regex.Escape(myNames(i)) & "\b", myLiteral.Replace("$", "$$"), RegexOptions.IgnoreCase)
+        Next
+        Return mySql
+    End Function
 
     Private Shared Sub WriteValue(ByVal w As BinaryWriter, ByVal kind As Char, ByVal scale As Integer, ByVal value As Object)
         Dim isNull As Boolean = IsDBNull(value)
