@@ -298,7 +298,7 @@ Public Class ZalvoLio
             Try
 
                 ' appPath keeps the trailing backslash so file names can be appended directly.
-                appPath = Windows.Forms.Application.ExecutablePath.Substring(0, Windows.Forms.Application.ExecutablePath.LastIndexOf("\") + 1)
+                appPath = Windows.Forms.Application.ExecutablePath.Substring(0, Windows.Forms.Application.ExecutablePath.LastIndexOfAny(New Char() {"\"c, "/"c}) + 1)
                 ' Indexes are zero-based: index 7 is the eighth line and names the mapping file,
                 ' and index 3 is the fourth line. A file with fewer than eight lines throws and is
                 ' logged as E1004. The XmlDocument then stays empty, so every lookup logs an error
@@ -339,10 +339,10 @@ Public Class ZalvoLio
 
         End Sub
         Public Function getFilePath(ByVal fullFileName As String)
-            Return fullFileName.Substring(0, fullFileName.LastIndexOf("\") + 1)
+            Return fullFileName.Substring(0, fullFileName.LastIndexOfAny(New Char() {"\"c, "/"c}) + 1)
         End Function
         Public Function getFileName(ByVal fullFileName As String)
-            Return fullFileName.Substring(fullFileName.LastIndexOf("\") + 1)
+            Return fullFileName.Substring(fullFileName.LastIndexOfAny(New Char() {"\"c, "/"c}) + 1)
         End Function
         Public Function getSystemParameter(ByVal key As String) As String
             Try

@@ -1422,6 +1422,27 @@ End Class
  System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.microsoft.com/crm/2006/WebServices")>  _
 Public Class WhoAmIResponse
     Inherits Response
+    
+    Private userIdField As System.Guid
+    Private businessUnitIdField As System.Guid
+    
+    Public Property UserId() As System.Guid
+        Get
+            Return Me.userIdField
+        End Get
+        Set
+            Me.userIdField = value
+        End Set
+    End Property
+    
+    Public Property BusinessUnitId() As System.Guid
+        Get
+            Return Me.businessUnitIdField
+        End Get
+        Set
+            Me.businessUnitIdField = value
+        End Set
+    End Property
 End Class
 
 '''<remarks/>

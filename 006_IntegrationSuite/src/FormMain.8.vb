@@ -218,7 +218,7 @@ Partial Public Class FormMain
 
             Dim rulesTable As New DataTable
             Dim rulesRow As DataRow
-            rulesTable = Entity_MiscNode_Get("rules")
+            rulesTable = Entity_MiscNode_Get("rules", name)
             ' These are the defaults: no match inserts, and one or several matches update. They
             ' stay in place when a rule row is missing or its value is not recognised.
             ComboConflictRuleNo.SelectedIndex = 0

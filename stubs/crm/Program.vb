@@ -15,12 +15,13 @@ Module Program
             If i > 0 And Not myLine.StartsWith("#") Then mySettings(myLine.Substring(0, i).Trim()) = myLine.Substring(i + 1).Trim()
         Next
 
+        ' The SOAP side first: it creates the store's tables before the SQL side takes connections.
+        Dim mySoap As New SoapServer(CInt(mySettings("soapport")), mySettings("odbc"), mySettings("user"), mySettings("organization"))
+        mySoap.Start()
         Dim mySql As New TdsServer(CInt(mySettings("sqlport")), mySettings("odbc"))
         mySql.Start()
-        ' The SOAP side (CrmService, MetadataService) starts here, e.g.:
-        ' Dim mySoap As New SoapServer(CInt(mySettings("soapport")), mySettings("odbc")) : mySoap.Start()
 
-        Console.WriteLine("CRM stand-in: SQL on 127.0.0.1," & mySettings("sqlport"))
+        Console.WriteLine("CRM stand-in: SQL on 127.0.0.1," & mySettings("sqlport") & ", web services on http://127.0.0.1:" & mySettings("soapport") & "/")
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 
