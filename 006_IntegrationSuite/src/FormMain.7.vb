@@ -491,6 +491,8 @@ Partial Public Class FormMain
             PropGridMain.SelectedObject = myPropTableMain
 
         Next rowMain
+        ' Mono's grid ignores the same object set again, so it is told to read the table anew.
+        PropGridMain.Refresh()
 
     End Sub
 
@@ -542,6 +544,7 @@ Partial Public Class FormMain
             PropGridExt.SelectedObject = myPropTableExt
 
         Next rowMain
+        PropGridExt.Refresh()
     End Sub
 
 
