@@ -1366,9 +1366,9 @@ Public Class clsMappingProject
                 End Get
                 Set(ByVal value As String)
                     Select Case value
-                        Case "Only insert"
+                        Case "Only insert", "i"
                             myMode = "i"
-                        Case "Only update"
+                        Case "Only update", "u"
                             myMode = "u"
                         Case Else
                             myMode = "iu"
