@@ -298,7 +298,7 @@ Public Class ZalvoLio
             Try
 
                 ' appPath keeps the trailing backslash so file names can be appended directly.
-                appPath = Windows.Forms.Application.ExecutablePath.Substring(0, Windows.Forms.Application.ExecutablePath.LastIndexOfAny(New Char() {"\"c, "/"c}) + 1)
+                appPath = System.Reflection.Assembly.GetExecutingAssembly().Location.Substring(0, System.Reflection.Assembly.GetExecutingAssembly().Location.LastIndexOfAny(New Char() {"\"c, "/"c}) + 1)
                 ' Indexes are zero-based: index 7 is the eighth line and names the mapping file,
                 ' and index 3 is the fourth line. A file with fewer than eight lines throws and is
                 ' logged as E1004. The XmlDocument then stays empty, so every lookup logs an error

@@ -473,7 +473,7 @@ Public Class clsXMLClassHandler
     ''' <summary>
     ''' Orders entities so each comes after the entities of the current class that its lookups point
     ''' to. When called recursively, entitiesOrdered is the shared result list. A one-entity input
-    ''' is returned as is. Failure inside the ordering throws "stop_execution". Entities still left
+    ''' of the first call is returned as is. Failure inside the ordering throws "stop_execution". Entities still left
     ''' over throw a circular-reference exception.
     ''' </summary>
     Private Function FixTransferOrder(ByVal entitiesToOrder() As clsEntity, Optional ByVal entitiesOrdered As ArrayList = Nothing) As clsEntity()
@@ -482,7 +482,7 @@ Public Class clsXMLClassHandler
         Dim entitiesToConsider As New ArrayList
         Dim cirretArray() As clsEntity = Nothing
         Dim altOrdArray As ArrayList = Nothing
-        If entitiesToOrder.Length = 1 Then
+        If entitiesToOrder.Length = 1 And IsNothing(entitiesOrdered) Then
 
             Dim aL As New ArrayList
             aL.Add(entitiesToOrder(0))
@@ -758,14 +758,14 @@ Public Class clsXMLClassHandler
                     drT = entityTable.NewRow
                     For Each dCol As DataColumn In dRw.Table.Columns
                         'Check if node exists in columns
-                        If Not IsNothing(attributs(0)) Then
+                        If Not IsNothing(attributs(0)) And Not IsNothing(drT) Then
                             For i = 0 To attributs(0).Length - 1
                                 If Not IsNothing(attributs(1)(i)) Then
                                     If attributs(1)(i).ToLower = dCol.ColumnName.ToLower Then
                                         Try
 
 
-                                            If Me.bolIsSyncronised AndAlso oFound And Not IsNothing(sDate) And IsDBNull(drT(ent.MatchDateField)) Then
+                                            If Me.bolIsSyncronised AndAlso oFound AndAlso Not IsNothing(sDate) AndAlso IsDBNull(drT(ent.MatchDateField)) Then
 
                                                 drT(ent.MatchDateField) = sDate
 
@@ -801,6 +801,7 @@ Public Class clsXMLClassHandler
                                                     Throw iEx
                                                 ElseIf iEx.InnerException.Message.ToLower = "skip_object" Then
                                                     Me.myXML.WriteToErrorLogg(iEx.Message & " This object was skipped.")
+                                                    drT = Nothing
                                                 Else
                                                     Dim ex As New System.Exception(iEx.Message, New Exception("stop_execution"))
                                                     Throw ex
@@ -822,7 +823,7 @@ Public Class clsXMLClassHandler
 
                     Next
                     If Not IsNothing(drT) Then
-                        drT("__QuickbixID") = dRw("__QuickbixID")
+                        drT("__ZalnozaID") = dRw("__ZalnozaID")
                         If Me.bolIsSyncronised = True Then
                             If Not IsNothing(Me.myLastTransferedDS) Then
                                 If Not IsNothing(Me.myLastTransferedDS.Tables(className & "." & ent.Name)) Then
@@ -1029,7 +1030,7 @@ Public Class clsXMLClassHandler
                                     If IsDBNull(drSource(sourceCell)) Then
                                         bolFound = True
 
-                                    ElseIf drSource(sourceCell) = "" Then
+                                    ElseIf drSource(sourceCell).ToString = "" Then
 
                                         bolFound = True
 

@@ -81,7 +81,6 @@ Public Class FormEditExistenceSql
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
-        Me.DialogResult = Windows.Forms.DialogResult.OK
         Dim HideDeletion As String = ""
 
         ' Only these entities in import direction select the real deletionStateCode. All other
@@ -170,6 +169,8 @@ Public Class FormEditExistenceSql
             TempExistenceSql = TempExistenceSql.Substring(0, TempExistenceSql.LastIndexOf("AND"))
             FormMain.ExistenceSql.Text = TempExistenceSql
             FormMain.HiddenSourceModDate.Text = ComboSourceModDate.Text
+            ' Set last: Mono closes a modal form, and so disposes this one, as soon as it is set.
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Error")

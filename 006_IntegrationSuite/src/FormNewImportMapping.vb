@@ -25,8 +25,6 @@ Partial Public Class FormNewImportMapping
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
-        Me.DialogResult = Windows.Forms.DialogResult.OK
-
         FormMain.DataGridEntityAttr.Rows.Clear()
 
         Try
@@ -78,6 +76,8 @@ Partial Public Class FormNewImportMapping
 
         End If
 
+        ' Set last: Mono closes a modal form, and so disposes this one, as soon as it is set.
+        Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
