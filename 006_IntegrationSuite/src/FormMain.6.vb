@@ -276,6 +276,7 @@ Partial Public Class FormMain
         DataGridEntityAttr.Rows(myIndex).Cells("EntAttrDescr").Value = attribute.TargetDescription
         DataGridEntityAttr.Rows(myIndex).Cells("EntAttrName").ToolTipText = attribute.TargetDescription
         DataGridEntityAttr.Rows(myIndex).Cells("EntAttrSize").Value = attribute.TargetSize
+        DataGridEntityAttr.Rows(myIndex).Cells("EntAttrDataType").Value = attribute.TargetType
         DataGridEntityAttr.Rows(myIndex).Cells("EntAttrDefValue").Value = attribute.TargetDefault
         DataGridEntityAttr.Rows(myIndex).Cells("EntAttrIsNullable").Value = attribute.TargetNullable
         DataGridEntityAttr.Rows(myIndex).Cells("EntAttrMode").Value = attribute.Mode

@@ -51,7 +51,8 @@ Public Class TdsServer
                             Dim myHeaders As Integer = BitConverter.ToInt32(myBody, 0)
                             RunBatch(w, myDb, Encoding.Unicode.GetString(myBody, myHeaders, myBody.Length - myHeaders))
                         Case &H3 ' RPC: sp_executesql with nvarchar parameters (SqlConnection.GetSchema)
-                            RunBatch(w, myDb, ReadExecuteSql(myBody))
+                            Dim myValues As New List(Of String)
+                            RunBatch(w, myDb, ReadExecuteSql(myBody, myValues), myValues)
                         Case &H6 ' attention
                             WriteDone(w, &H20, 0)
                         Case Else
@@ -71,7 +72,7 @@ Public Class TdsServer
     ''' Runs one batch on PostgreSQL. SET FMTONLY ON (FillSchema) returns the columns without rows;
     ''' the SET options SqlClient puts around the statement are dropped; TOP n becomes LIMIT n.
     ''' </summary>
-    Private Sub RunBatch(ByVal w As BinaryWriter, ByVal db As OdbcConnection, ByVal sql As String)
+    Private Sub RunBatch(ByVal w As BinaryWriter, ByVal db As OdbcConnection, ByVal sql As String, Optional ByVal values As List(Of String) = Nothing)
         Console.WriteLine("SQL: " & sql)
         If sql Is Nothing Then
             WriteError(w, "The CRM stand-in answers SQL batches and sp_executesql with nvarchar parameters only.")
@@ -88,60 +89,67 @@ Public Class TdsServer
         Dim myStart As Long = w.BaseStream.Position
         Try
             If db.State <> ConnectionState.Open Then db.Open()
-            Using myCommand As New OdbcCommand(sql, db), r As OdbcDataReader = myCommand.ExecuteReader()
-                If r.FieldCount = 0 Then
-                    WriteDone(w, &H10, Math.Max(r.RecordsAffected, 0))
-                    Return
-                End If
-                Dim myKinds(r.FieldCount - 1) As Char
-                Dim myScales(r.FieldCount - 1) As Integer
-                Dim mySchema As DataTable = r.GetSchemaTable()
-                w.Write(CByte(&H81))
-                w.Write(CShort(r.FieldCount))
-                For i As Integer = 0 To r.FieldCount - 1
-                    w.Write(0)
-                    w.Write(CShort(9)) ' nullable, updatable
-                    Dim mySize As Integer = CInt(Val(mySchema.Rows(i)("ColumnSize").ToString()))
-                    Select Case Type.GetTypeCode(r.GetFieldType(i))
-                        Case TypeCode.Int16, TypeCode.Int32, TypeCode.Int64
-                            myKinds(i) = "i"c
-                            w.Write(New Byte() {&H26, CByte(Runtime.InteropServices.Marshal.SizeOf(r.GetFieldType(i)))})
-                        Case TypeCode.Boolean
-                            myKinds(i) = "b"c
-                            w.Write(New Byte() {&H68, 1})
-                        Case TypeCode.Double, TypeCode.Single
-                            myKinds(i) = "f"c
-                            w.Write(New Byte() {&H6D, 8})
-                        Case TypeCode.Decimal
-                            myKinds(i) = "d"c
-                            myScales(i) = Math.Min(CInt(Val(mySchema.Rows(i)("NumericScale").ToString())), 38)
-                            w.Write(New Byte() {&H6A, 17, 38, CByte(myScales(i))})
-                        Case TypeCode.DateTime
-                            myKinds(i) = "t"c
-                            w.Write(New Byte() {&H6F, 8})
-                        Case Else
-                            If r.GetFieldType(i) Is GetType(Guid) Then
-                                myKinds(i) = "g"c
-                                w.Write(New Byte() {&H24, 16})
-                            Else
-                                ' nvarchar(n), or nvarchar(max) beyond 4000 characters
-                                myKinds(i) = If(mySize > 0 And mySize <= 4000, "s"c, "m"c)
-                                w.Write(CByte(&HE7))
-                                w.Write(If(myKinds(i) = "s"c, CShort(mySize * 2), CShort(-1)))
-                                w.Write(New Byte() {9, 4, &HD0, 0, &H34})
-                            End If
-                    End Select
-                    WriteBText(w, If(r.GetName(i) = "?column?", "", r.GetName(i)))
-                Next
-                Dim myCount As Long = 0
-                Do While Not mySchemaOnly AndAlso r.Read()
-                    w.Write(CByte(&HD1))
-                    For i As Integer = 0 To r.FieldCount - 1
-                        WriteValue(w, myKinds(i), myScales(i), r.GetValue(i))
+            Using myCommand As New OdbcCommand(sql, db)
+                If values IsNot Nothing Then
+                    For Each myValue As String In values
+                        myCommand.Parameters.AddWithValue("p" & myCommand.Parameters.Count, If(myValue Is Nothing, DBNull.Value, CObj(myValue)))
                     Next
-                    myCount += 1
-                Loop
-                WriteDone(w, &H10, myCount)
+                End If
+                Using r As OdbcDataReader = myCommand.ExecuteReader()
+                    If r.FieldCount = 0 Then
+                        WriteDone(w, &H10, Math.Max(r.RecordsAffected, 0))
+                        Return
+                    End If
+                    Dim myKinds(r.FieldCount - 1) As Char
+                    Dim myScales(r.FieldCount - 1) As Integer
+                    Dim mySchema As DataTable = r.GetSchemaTable()
+                    w.Write(CByte(&H81))
+                    w.Write(CShort(r.FieldCount))
+                    For i As Integer = 0 To r.FieldCount - 1
+                        w.Write(0)
+                        w.Write(CShort(9)) ' nullable, updatable
+                        Dim mySize As Integer = CInt(Val(mySchema.Rows(i)("ColumnSize").ToString()))
+                        Select Case Type.GetTypeCode(r.GetFieldType(i))
+                            Case TypeCode.Int16, TypeCode.Int32, TypeCode.Int64
+                                myKinds(i) = "i"c
+                                w.Write(New Byte() {&H26, CByte(Runtime.InteropServices.Marshal.SizeOf(r.GetFieldType(i)))})
+                            Case TypeCode.Boolean
+                                myKinds(i) = "b"c
+                                w.Write(New Byte() {&H68, 1})
+                            Case TypeCode.Double, TypeCode.Single
+                                myKinds(i) = "f"c
+                                w.Write(New Byte() {&H6D, 8})
+                            Case TypeCode.Decimal
+                                myKinds(i) = "d"c
+                                myScales(i) = Math.Min(CInt(Val(mySchema.Rows(i)("NumericScale").ToString())), 38)
+                                w.Write(New Byte() {&H6A, 17, 38, CByte(myScales(i))})
+                            Case TypeCode.DateTime
+                                myKinds(i) = "t"c
+                                w.Write(New Byte() {&H6F, 8})
+                            Case Else
+                                If r.GetFieldType(i) Is GetType(Guid) Then
+                                    myKinds(i) = "g"c
+                                    w.Write(New Byte() {&H24, 16})
+                                Else
+                                    ' nvarchar(n), or nvarchar(max) beyond 4000 characters
+                                    myKinds(i) = If(mySize > 0 And mySize <= 4000, "s"c, "m"c)
+                                    w.Write(CByte(&HE7))
+                                    w.Write(If(myKinds(i) = "s"c, CShort(mySize * 2), CShort(-1)))
+                                    w.Write(New Byte() {9, 4, &HD0, 0, &H34})
+                                End If
+                        End Select
+                        WriteBText(w, If(r.GetName(i) = "?column?", "", r.GetName(i)))
+                    Next
+                    Dim myCount As Long = 0
+                    Do While Not mySchemaOnly AndAlso r.Read()
+                        w.Write(CByte(&HD1))
+                        For i As Integer = 0 To r.FieldCount - 1
+                            WriteValue(w, myKinds(i), myScales(i), r.GetValue(i))
+                        Next
+                        myCount += 1
+                    Loop
+                    WriteDone(w, &H10, myCount)
+                End Using
             End Using
         Catch ex As Exception
             w.BaseStream.SetLength(myStart)
@@ -150,10 +158,10 @@ Public Class TdsServer
     End Sub
 
     ''' <summary>
-    ''' The statement of an sp_executesql call with its nvarchar parameters put in as literals, or
-    ''' Nothing for another call.
+    ''' The statement of an sp_executesql call with an ODBC marker for each use of its nvarchar
+    ''' parameters, whose values go to values in the markers' order, or Nothing for another call.
     ''' </summary>
-    Private Shared Function ReadExecuteSql(ByVal body As Byte()) As String
+    Private Shared Function ReadExecuteSql(ByVal body As Byte(), ByVal values As List(Of String)) As String
         Dim p As Integer = BitConverter.ToInt32(body, 0)
         If BitConverter.ToInt32(body, p) <> &HAFFFF Then Return Nothing
         p += 6
@@ -171,12 +179,12 @@ Public Class TdsServer
                 p += myLength
             End If
         Loop
-        Dim mySql As String = myValues(0)
-        For i As Integer = 2 To myNames.Count - 1
-            Dim myLiteral As String = If(myValues(i) Is Nothing, "NULL", "'" & myValues(i).Replace("'", "''") & "'")
-            mySql = Regex.Replace(mySql, Regex.Escape(myNames(i)) & "\b", myLiteral.Replace("$", "$$"), RegexOptions.IgnoreCase)
-        Next
-        Return mySql
+        If myNames.Count < 3 Then Return myValues(0)
+        Return Regex.Replace(myValues(0), "(" & String.Join("|", myNames.Skip(2).Select(Function(n) Regex.Escape(n))) & ")\b",
+                             Function(m)
+                                 values.Add(myValues(myNames.FindIndex(Function(n) String.Equals(n, m.Value, StringComparison.OrdinalIgnoreCase))))
+                                 Return "?"
+                             End Function, RegexOptions.IgnoreCase)
     End Function
 
     Private Shared Sub WriteValue(ByVal w As BinaryWriter, ByVal kind As Char, ByVal scale As Integer, ByVal value As Object)
