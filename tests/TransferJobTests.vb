@@ -82,6 +82,34 @@ Public Class TransferJobTests
         Assert.Equal({"job-1|Ann Ltd|12.5000", "job-2|Bob Ltd|3.0000"}, Accounts())
     End Sub
 
+    ''' <summary>
+    ''' The external system as the Movex adaptor (type 1): existence through its ODBC source, each
+    ''' record written with the entity's insert web service, here a listener of the test's own.
+    ''' </summary>
+    <Fact>
+    Public Sub MovexExportCallsTheEntitysInsertWebService()
+        EditMapping(Sub(doc As XmlDocument)
+                        Dim external As XmlNode = doc.SelectSingleNode("//settings/external")
+                        external.Attributes("type").Value = "1"
+                        external.InnerXml &= "<server_url>http://127.0.0.1:18081</server_url><application_name>MWS</application_name>"
+                        doc.SelectSingleNode("//export/entities/entity").InnerXml &= "<entity_settings><movex_ws insertwsname=""CRS610MI"" insertmethodname=""Add"" updatewsname=""CRS610MI"" updatemethodname=""Chg"" /></entity_settings>"
+                    End Sub)
+        AddAccount("job-1", "Ann Ltd", 12.5D)
+        Dim calls As New List(Of String)
+        Using server As New Net.HttpListener
+            server.Prefixes.Add("http://127.0.0.1:18081/")
+            server.Start()
+            server.BeginGetContext(Sub(result)
+                                       Dim context As Net.HttpListenerContext = server.EndGetContext(result)
+                                       calls.Add(context.Request.Url.AbsolutePath & " " & New StreamReader(context.Request.InputStream).ReadToEnd)
+                                       context.Response.Close()
+                                   End Sub, Nothing)
+            Run(clsXMLParser.ClassType.RIGHT)
+        End Using
+        Assert.Equal("/MWS/CRS610MI/Add custno=job-1&custname=Ann+Ltd&credit=12.5000", Assert.Single(calls))
+        Assert.Equal({"job_customer True"}, myTransfered)
+    End Sub
+
     <Fact>
     Public Sub DemoModeStopsTheJobAfterFiveRecords()
         For i As Integer = 1 To 6
