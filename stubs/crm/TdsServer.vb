@@ -158,7 +158,7 @@ Public Class TdsServer
     End Sub
 
     ''' <summary>
-    ''' The statement of an sp_executesql call with an ODBC marker for each use of its nvarchar
+    ''' The statement of an sp_executesql call with a varchar ODBC marker for each use of its nvarchar
     ''' parameters, whose values go to values in the markers' order, or Nothing for another call.
     ''' </summary>
     Private Shared Function ReadExecuteSql(ByVal body As Byte(), ByVal values As List(Of String)) As String
@@ -183,7 +183,7 @@ Public Class TdsServer
         Return Regex.Replace(myValues(0), "(" & String.Join("|", myNames.Skip(2).Select(Function(n) Regex.Escape(n))) & ")\b",
                              Function(m)
                                  values.Add(myValues(myNames.FindIndex(Function(n) String.Equals(n, m.Value, StringComparison.OrdinalIgnoreCase))))
-                                 Return "?"
+                                 Return "CAST(? AS varchar)"
                              End Function, RegexOptions.IgnoreCase)
     End Function
 
