@@ -1,5 +1,4 @@
 Imports System.Data.Odbc
-Imports System.Globalization
 Imports Xunit
 
 ''' <summary>
@@ -13,7 +12,7 @@ Public Class CrmConnectorTests
     Private myXML As clsXMLParser
 
     Public Sub New()
-        Execute("DELETE FROM account WHERE accountnumber LIKE 'test-%'")
+        TransferJobTests.Execute(cStore, "DELETE FROM account WHERE accountnumber LIKE 'test-%'")
         myXML = New clsXMLParser("crm_mapping.xml", XMLParserTests.CopyMapping("crm_mapping.xml"))
     End Sub
 
@@ -87,17 +86,8 @@ Public Class CrmConnectorTests
         NewConnector().SendDynamicEntityToCRM(cls, ent, dsMapped, False, dsSource)
     End Sub
 
-    Private Sub Execute(ByVal sql As String)
-        Using cn As New OdbcConnection(cStore)
-            cn.Open()
-            Call New OdbcCommand(sql, cn).ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Function Stored() As String()
-        Dim dt As New DataTable
-        Call New OdbcDataAdapter("SELECT accountnumber, name, industrycode, creditlimit FROM account WHERE accountnumber LIKE 'test-%' ORDER BY accountnumber", cStore).Fill(dt)
-        Return dt.Select.Select(Function(r) String.Format(CultureInfo.InvariantCulture, "{0}|{1}|{2}|{3}", r(0), r(1), r(2), r(3))).ToArray
+        Return TransferJobTests.Rows(cStore, "SELECT accountnumber, name, industrycode, creditlimit FROM account WHERE accountnumber LIKE 'test-%' ORDER BY accountnumber")
     End Function
 
 End Class

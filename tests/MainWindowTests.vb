@@ -1,4 +1,3 @@
-Imports System.Data.Odbc
 Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
@@ -21,10 +20,10 @@ Public Class MainWindowTests
 
     Public Sub New()
         Directory.CreateDirectory(myFolder)
-        Execute(cStore, "DELETE FROM contact WHERE lastname LIKE 'gui-%'")
-        Execute(cExternal, "DROP TABLE IF EXISTS gui_person; CREATE TABLE gui_person (id serial PRIMARY KEY, firstname varchar(50), lastname varchar(50))")
-        Execute(cExternal, "DROP TABLE IF EXISTS gui_contact; CREATE TABLE gui_contact (id serial PRIMARY KEY, firstname varchar(50), lastname varchar(50))")
-        Execute(cExternal, "INSERT INTO gui_person (firstname, lastname) VALUES ('Ann', 'gui-Smith'), ('Bob', 'gui-Jones')")
+        TransferJobTests.Execute(cStore, "DELETE FROM contact WHERE lastname LIKE 'gui-%'")
+        TransferJobTests.Execute(cExternal, "DROP TABLE IF EXISTS gui_person; CREATE TABLE gui_person (id serial PRIMARY KEY, firstname varchar(50), lastname varchar(50))")
+        TransferJobTests.Execute(cExternal, "DROP TABLE IF EXISTS gui_contact; CREATE TABLE gui_contact (id serial PRIMARY KEY, firstname varchar(50), lastname varchar(50))")
+        TransferJobTests.Execute(cExternal, "INSERT INTO gui_person (firstname, lastname) VALUES ('Ann', 'gui-Smith'), ('Bob', 'gui-Jones')")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -70,8 +69,8 @@ Public Class MainWindowTests
     Public Sub BulkWizardImportsAndExportsTheProjectAndShowsTheErrorLog()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "gui_project.xml"), myFolder & "gui_project.xml")
         Assert.Equal({"The import has finished!", "import|contact|2|0|2", "eventlog: ~$gui_project.xml.tmp.log", "The export has finished!", "export|gui_contact|2|0|2"}, Run("bulk"))
-        Assert.Equal({"Anna|gui-Smith", "Bob|gui-Jones"}, Rows(cStore, "SELECT firstname, lastname FROM contact WHERE lastname LIKE 'gui-%' ORDER BY lastname DESC"))
-        Assert.Equal({"Anna|gui-Smith", "Bob|gui-Jones"}, Rows(cExternal, "SELECT firstname, lastname FROM gui_contact ORDER BY lastname DESC"))
+        Assert.Equal({"Anna|gui-Smith", "Bob|gui-Jones"}, TransferJobTests.Rows(cStore, "SELECT firstname, lastname FROM contact WHERE lastname LIKE 'gui-%' ORDER BY lastname DESC"))
+        Assert.Equal({"Anna|gui-Smith", "Bob|gui-Jones"}, TransferJobTests.Rows(cExternal, "SELECT firstname, lastname FROM gui_contact ORDER BY lastname DESC"))
     End Sub
 
     <Fact>
@@ -90,19 +89,6 @@ Public Class MainWindowTests
             If Not myProcess.WaitForExit(120000) Then myProcess.Kill()
             Return myProcess.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         End Using
-    End Function
-
-    Private Shared Sub Execute(ByVal connection As String, ByVal sql As String)
-        Using cn As New OdbcConnection(connection)
-            cn.Open()
-            Call New OdbcCommand(sql, cn).ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Shared Function Rows(ByVal connection As String, ByVal sql As String) As String()
-        Dim dt As New DataTable
-        Call New OdbcDataAdapter(sql, connection).Fill(dt)
-        Return dt.Select.Select(Function(r) String.Join("|", r.ItemArray)).ToArray
     End Function
 
     Private Shared myMain As IntegrationSuite.FormMain

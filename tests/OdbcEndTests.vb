@@ -1,5 +1,3 @@
-Imports System.Data.Odbc
-Imports System.Globalization
 Imports Xunit
 
 ''' <summary>
@@ -119,21 +117,11 @@ Public Class OdbcEndTests
     End Sub
 
     Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using cn As New OdbcConnection(cConnection)
-            cn.Open()
-            Dim cmd As New OdbcCommand(sql, cn)
-            For Each value As Object In values
-                cmd.Parameters.AddWithValue("p", value)
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
+        TransferJobTests.Execute(cConnection, sql, values)
     End Sub
 
     Private Function Stored() As String()
-        Dim dt As New DataTable
-        Dim da As New OdbcDataAdapter("SELECT custname, credit FROM odbc_customer ORDER BY id", cConnection)
-        da.Fill(dt)
-        Return dt.Select.Select(Function(r) String.Format(CultureInfo.InvariantCulture, "{0}|{1}", r(0), r(1))).ToArray
+        Return TransferJobTests.Rows(cConnection, "SELECT custname, credit FROM odbc_customer ORDER BY id")
     End Function
 
 End Class

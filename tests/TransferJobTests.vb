@@ -217,7 +217,7 @@ Public Class TransferJobTests
         Return Rows(cStore, "SELECT accountnumber, name, creditlimit FROM account WHERE accountnumber LIKE 'job-%' ORDER BY accountnumber")
     End Function
 
-    Private Shared Sub Execute(ByVal connection As String, ByVal sql As String, ByVal ParamArray values() As Object)
+    Friend Shared Sub Execute(ByVal connection As String, ByVal sql As String, ByVal ParamArray values() As Object)
         Using cn As New OdbcConnection(connection)
             cn.Open()
             Dim cmd As New OdbcCommand(sql, cn)
@@ -228,7 +228,7 @@ Public Class TransferJobTests
         End Using
     End Sub
 
-    Private Shared Function Rows(ByVal connection As String, ByVal sql As String) As String()
+    Friend Shared Function Rows(ByVal connection As String, ByVal sql As String) As String()
         Dim dt As New DataTable
         Call New OdbcDataAdapter(sql, connection).Fill(dt)
         Return dt.Select.Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Convert.ToString(v, CultureInfo.InvariantCulture)))).ToArray

@@ -137,6 +137,7 @@ Public Class clsXMLParser
         If IsNothing(sql) Then
             Return sql
         End If
+        Dim systemNode As XmlNode = GetElementNode("system")
         Dim startPos As Integer = sql.IndexOf(cSystem)
         Do While startPos >= 0
             Dim endPos As Integer = sql.IndexOf("]", startPos)
@@ -150,7 +151,6 @@ Public Class clsXMLParser
                 End If
             End If
             Dim value As String = ""
-            Dim systemNode As XmlNode = GetElementNode("system")
             If Not IsNothing(systemNode) AndAlso Not IsNothing(systemNode.Item(name)) Then
                 value = systemNode.Item(name).InnerText
             End If
