@@ -356,7 +356,7 @@ Partial Class FormBulkWizard
         '
         Me.ExpSyncDate.BackColor = System.Drawing.Color.WhiteSmoke
         Me.ExpSyncDate.Enabled = False
-        Me.ExpSyncDate.Location = New System.Drawing.Point(6, 245)
+        Me.ExpSyncDate.Location = New System.Drawing.Point(6, 304)
         Me.ExpSyncDate.Name = "ExpSyncDate"
         Me.ExpSyncDate.Size = New System.Drawing.Size(234, 20)
         Me.ExpSyncDate.TabIndex = 136
@@ -365,7 +365,7 @@ Partial Class FormBulkWizard
         '
         Me.ImpSyncDate.BackColor = System.Drawing.Color.WhiteSmoke
         Me.ImpSyncDate.Enabled = False
-        Me.ImpSyncDate.Location = New System.Drawing.Point(6, 304)
+        Me.ImpSyncDate.Location = New System.Drawing.Point(6, 245)
         Me.ImpSyncDate.Name = "ImpSyncDate"
         Me.ImpSyncDate.Size = New System.Drawing.Size(234, 20)
         Me.ImpSyncDate.TabIndex = 135
