@@ -84,7 +84,8 @@ Public Class TransferJobTests
 
     ''' <summary>
     ''' The external system as the Movex adaptor (type 1): existence through its ODBC source, each
-    ''' record written with the entity's insert web service, here a listener of the test's own.
+    ''' record written with the entity's insert web service, here the Movex stand-in (stubs/movex)
+    ''' started as the README starts it; what it prints shows the call.
     ''' </summary>
     <Fact>
     Public Sub MovexExportCallsTheEntitysInsertWebService()
@@ -95,18 +96,17 @@ Public Class TransferJobTests
                         doc.SelectSingleNode("//export/entities/entity").InnerXml &= "<entity_settings><movex_ws insertwsname=""CRS610MI"" insertmethodname=""Add"" updatewsname=""CRS610MI"" updatemethodname=""Chg"" /></entity_settings>"
                     End Sub)
         AddAccount("job-1", "Ann Ltd", 12.5D)
-        Dim calls As New List(Of String)
-        Using server As New Net.HttpListener
-            server.Prefixes.Add("http://127.0.0.1:18081/")
-            server.Start()
-            server.BeginGetContext(Sub(result)
-                                       Dim context As Net.HttpListenerContext = server.EndGetContext(result)
-                                       calls.Add(context.Request.Url.AbsolutePath & " " & New StreamReader(context.Request.InputStream).ReadToEnd)
-                                       context.Response.Close()
-                                   End Sub, Nothing)
+        Dim standIn As New ProcessStartInfo("mono", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../stubs/movex/bin/Debug/MovexStandIn.exe"))
+        standIn.UseShellExecute = False
+        standIn.RedirectStandardOutput = True
+        Dim output As String
+        Using server As Process = Process.Start(standIn)
+            server.StandardOutput.ReadLine()
             Run(clsXMLParser.ClassType.RIGHT)
+            server.Kill()
+            output = server.StandardOutput.ReadToEnd()
         End Using
-        Assert.Equal("/MWS/CRS610MI/Add custno=job-1&custname=Ann+Ltd&credit=12.5000", Assert.Single(calls))
+        Assert.Equal("CRS610MI Add user=integration custno=job-1&custname=Ann+Ltd&credit=12.5000", output.Trim())
         Assert.Equal({"job_customer True"}, myTransfered)
     End Sub
 
