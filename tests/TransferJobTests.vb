@@ -85,18 +85,18 @@ Public Class TransferJobTests
     ''' <summary>
     ''' The external system as the Movex adaptor (type 1): existence through its ODBC source, each
     ''' record written with the entity's insert web service, here the Movex stand-in (stubs/movex)
-    ''' started as the README starts it; what it prints shows the call.
+    ''' on a port of the test's own, beside one the README may have started; what it prints shows the call.
     ''' </summary>
     <Fact>
     Public Sub MovexExportCallsTheEntitysInsertWebService()
         EditMapping(Sub(doc As XmlDocument)
                         Dim external As XmlNode = doc.SelectSingleNode("//settings/external")
                         external.Attributes("type").Value = "1"
-                        external.InnerXml &= "<server_url>http://127.0.0.1:18081</server_url><application_name>MWS</application_name>"
+                        external.InnerXml &= "<server_url>http://127.0.0.1:18082</server_url><application_name>MWS</application_name>"
                         doc.SelectSingleNode("//export/entities/entity").InnerXml &= "<entity_settings><movex_ws insertwsname=""CRS610MI"" insertmethodname=""Add"" updatewsname=""CRS610MI"" updatemethodname=""Chg"" /></entity_settings>"
                     End Sub)
         AddAccount("job-1", "Ann Ltd", 12.5D)
-        Dim standIn As New ProcessStartInfo("mono", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../stubs/movex/bin/Debug/MovexStandIn.exe"))
+        Dim standIn As New ProcessStartInfo("mono", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../stubs/movex/bin/Debug/MovexStandIn.exe") & " port=18082")
         standIn.UseShellExecute = False
         standIn.RedirectStandardOutput = True
         Dim output As String
