@@ -49,7 +49,7 @@ Imports System.IO
         '
         'ServiceInstaller1
         '
-        Dim iniFileContent() As String = System.IO.File.ReadAllLines("ZalvoLio.ini")
+        Dim iniFileContent() As String = System.IO.File.ReadAllLines(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(ProjectInstaller).Assembly.Location), "ZalvoLio.ini"))
         Me.ServiceInstaller1.DisplayName = iniFileContent(1)
         Me.ServiceInstaller1.ServiceName = iniFileContent(3)
         Me.ServiceInstaller1.Description = iniFileContent(5)
