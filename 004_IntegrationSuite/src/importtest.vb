@@ -82,8 +82,10 @@ Public Class importtest
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
-        ' Cycles through the tables of myDS; with three tables the index goes 0, 1, 2, 0. myDS
-        ' must already be set by Import or Export.
+        ' Cycles through the tables of myDS; with three tables the index goes 0, 1, 2, 0. Until
+        ' Import or Export has set myDS the click does nothing.
+        If myDS Is Nothing Then Exit Sub
+
         tableIndex = tableIndex + 1
 
         If tableIndex >= myDS.Tables.Count Then
@@ -99,6 +101,8 @@ Public Class importtest
 
         ' index is shared with Button6, so one toggle's state decides what the other shows next.
         ' tableIndex is not reset when myDS changes.
+        If myImport Is Nothing Then Exit Sub
+
         If index = 0 Then
             index = 1
             myDS = myImport.MappedData
@@ -112,6 +116,8 @@ Public Class importtest
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+
+        If myExport Is Nothing Then Exit Sub
 
         If index = 0 Then
             index = 1
