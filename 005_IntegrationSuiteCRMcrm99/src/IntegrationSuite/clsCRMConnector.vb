@@ -120,7 +120,7 @@ Public Class clsCRMConnector
       End If
 
     Catch ex As Exception
-
+      Throw
     End Try
     For RuleCount As Integer = 0 To 2
       If ent.Rules(RuleCount).Value = "no" Then
@@ -296,19 +296,19 @@ Public Class clsCRMConnector
               Case Is = "annotation" : assigneeObject = New CRM_crm99.TargetOwnedAnnotation
               Case Is = "appointment" : assigneeObject = New CRM_crm99.TargetOwnedAppointment
               Case Is = "campaign" : assigneeObject = New CRM_crm99.TargetOwnedCampaign
-              Case Is = "campaign activity" : assigneeObject = New CRM_crm99.TargetOwnedCampaignActivity
-              Case Is = "campaign response" : assigneeObject = New CRM_crm99.TargetOwnedCampaignResponse
+              Case Is = "campaignactivity" : assigneeObject = New CRM_crm99.TargetOwnedCampaignActivity
+              Case Is = "campaignresponse" : assigneeObject = New CRM_crm99.TargetOwnedCampaignResponse
               Case Is = "contact" : assigneeObject = New CRM_crm99.TargetOwnedContact
               Case Is = "contract" : assigneeObject = New CRM_crm99.TargetOwnedContract
               Case Is = "invoice" : assigneeObject = New CRM_crm99.TargetOwnedInvoice
               Case Is = "lead" : assigneeObject = New CRM_crm99.TargetOwnedLead
               Case Is = "opportunity" : assigneeObject = New CRM_crm99.TargetOwnedOpportunity
-              Case Is = "phone call" : assigneeObject = New CRM_crm99.TargetOwnedPhoneCall
+              Case Is = "phonecall" : assigneeObject = New CRM_crm99.TargetOwnedPhoneCall
               Case Is = "quote" : assigneeObject = New CRM_crm99.TargetOwnedQuote
-              Case Is = "sales order" : assigneeObject = New CRM_crm99.TargetOwnedSalesOrder
+              Case Is = "salesorder" : assigneeObject = New CRM_crm99.TargetOwnedSalesOrder
               Case Is = "task" : assigneeObject = New CRM_crm99.TargetOwnedTask
             End Select
-            If Not assigneeObject.GetType.ToString.ToLower = "Object" Then
+            If Not IsNothing(assigneeObject) Then
               assigneeObject.EntityId = myid
               Dim changeOwnerRequest As New CRM_crm99.AssignRequest
               changeOwnerRequest.Assignee = prin
@@ -336,7 +336,7 @@ Public Class clsCRMConnector
     End If
     UpdateDynamicEntity(cls, ent, dsValues, isSyncronized, dssource)
     InsertDynamicEntity(cls, ent, dsValues, isSyncronized, dssource)
-
+    Return True
   End Function
 
   Private Sub InsertDynamicEntity(ByRef cls As clsXMLClass, ByRef ent As clsEntity, ByVal dsValues As DataSet, ByVal isSynchronized As Boolean, ByRef dssource As DataSet)
@@ -501,7 +501,8 @@ Public Class clsCRMConnector
                 If Not dr(Col.ColumnName).ToString = System.Guid.Empty.ToString Then
                   ReDim Preserve props(PropertCounter)
                   Dim objid As New Guid(dr(Col.ColumnName).ToString)
-
+                  Dim CustomerObject As clsEntity.clsTargetAttribute = DirectCast(ent.GetAttribut(AttName), clsEntity.clsTargetAttribute)
+                  If Not String.IsNullOrEmpty(CustomerObject.LookupData.EntityName) Then ObjectTypeCode = CustomerObject.LookupData.EntityName
                   props(PropertCounter) = CreateCustomerProperty(Col.ColumnName, objid, ObjectTypeCode)
                 End If
               Case Is = "namereference"
@@ -839,7 +840,7 @@ Public Class clsCRMConnector
             Dim myProperty As CRM_crm99.StringProperty
             myProperty = DirectCast(updateEntity.Properties(count), StringProperty)
             name = myProperty.Value
-            Exit Function
+            Exit For
           End If
         Next
         Dim entityCreditLimit As New CrmMoneyProperty()
