@@ -113,8 +113,7 @@ Public Class FormAttRules
                         Dim rowNumber As Integer = DataGridDefault.Rows.Add(1)
                         ' Each stored action is split on spaces. Item 0 is the source field, item
                         ' 1 the operator, and the rest is rejoined as the value. For example,
-                        ' "Status = In progress" loads as "Status", "=" and " In progress", with a
-                        ' leading space.
+                        ' "Status = In progress" loads as "Status", "=" and "In progress".
                         Dim rarr() As String = Split(row(2).ToString, " ")
                         DataGridDefault.Rows(rowNumber).Cells(0).Value = rarr(0)
                         ' An action with no space makes this index throw. The row added above then
@@ -127,7 +126,7 @@ Public Class FormAttRules
                                 _compVal = _compVal & " " & rarr(i)
                             Next
 
-                            DataGridDefault.Rows(rowNumber).Cells(2).Value = _compVal
+                            DataGridDefault.Rows(rowNumber).Cells(2).Value = _compVal.Substring(1)
                         End If
 
 
