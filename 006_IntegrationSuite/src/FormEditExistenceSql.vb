@@ -251,7 +251,7 @@ Public Class FormEditExistenceSql
                 fldDepth = 0
                 WhereSqlStart = myExistenceSql
                 ' This finds the top-level "from" and splits off the select list and the where
-                ' clause. Parse failures are swallowed and leave the grid partly filled.
+                ' clause. Parse failures are reported and leave the grid partly filled.
                 For Each ch As Char In WhereSqlStart
                     Select Case ch
                         Case "("c
@@ -266,7 +266,7 @@ Public Class FormEditExistenceSql
                                 ' character in the edited text, which is 8 characters longer.
                                 WhereSqlStart = WhereSqlStart.Substring(0, fldDepth) & "QBX_COMMA" & WhereSqlStart.Substring(fldDepth + 1)
                                 fldDepth += 8
-                            ElseIf parDepth = 0 And WhereSqlStart.Substring(fldDepth, 4).ToLower() = "from" Then
+                            ElseIf parDepth = 0 And fldDepth > 0 AndAlso WhereSqlStart.Substring(fldDepth - 1, 6).ToLower() = " from " Then
                                 ' The 7 skips "select " at the start. This is why the ExistenceSql
                                 ' setter trims the value.
                                 TempSplitSql = WhereSqlStart.Substring(7, fldDepth - 7)
@@ -304,6 +304,7 @@ Public Class FormEditExistenceSql
                     i = i + 3
                 Next
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
             End Try
         End If
 
