@@ -231,6 +231,10 @@ Public Class FormLookup
                         ' that box unselected. The match ignores case but shows the stored
                         ' spelling.
                         If myReturnAttributeName.ToLower = mycolumn.ColumnName.ToLower Then ReturnAttr.Text = myReturnAttributeName
+                    Catch ex As Exception
+
+                    End Try
+                    Try
                         If myLookupAttributeName.ToLower = mycolumn.ColumnName.ToLower Then LookupAttr.Text = myLookupAttributeName
                     Catch ex As Exception
 
