@@ -109,7 +109,7 @@ Partial Public Class FormMain
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
         End Try
     End Sub
 
@@ -126,7 +126,7 @@ Partial Public Class FormMain
 
       End If
     Catch ex As Exception
-
+      MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
     End Try
   End Sub
 
@@ -173,7 +173,9 @@ Partial Public Class FormMain
                 Call Attribute_Delete(DataGridEntityAttr.SelectedRows(j).Cells("EntAttrName").Value, HiddenMainObjectName.Text, HiddenMainObjectDirection.Text)
             Next
 
-            DataGridEntityAttr.Rows.RemoveAt(DataGridEntityAttr.SelectedRows(0).Index)
+            For j = DataGridEntityAttr.SelectedRows.Count - 1 To 0 Step -1
+                DataGridEntityAttr.Rows.Remove(DataGridEntityAttr.SelectedRows(j))
+            Next
         Catch ex As Exception
             Exit Sub
         End Try
@@ -244,7 +246,7 @@ Partial Public Class FormMain
     Private Sub DataGridEntityAttr_RowEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridEntityAttr.RowEnter
         Try
             Me.RightClickMenuMappedAttr_Remove.Enabled = True
-            Me.RightClickMenuMappedAttr_Remove.Text = "Remove '" & DataGridEntityAttr.SelectedRows(0).Cells("EntAttrName").Value & "'"
+            Me.RightClickMenuMappedAttr_Remove.Text = "Remove '" & DataGridEntityAttr.Rows(e.RowIndex).Cells("EntAttrName").Value & "'"
             Me.RemoveAttributeToolStripMenuItem.Enabled = True
             Me.EditLookupToolStripMenuItem.Enabled = True
             Me.EditAttributeRulesToolStripMenuItem.Enabled = True
@@ -284,7 +286,7 @@ Partial Public Class FormMain
     Private Sub DataGridAttrSearch_RowEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridAttrSearch.RowEnter
         Try
             Me.RightClickMenuAttrExp_Add.Enabled = True
-            Me.RightClickMenuAttrExp_Add.Text = "Add '" & DataGridAttrSearch.SelectedRows(0).Cells("AttrName").Value & "'"
+            Me.RightClickMenuAttrExp_Add.Text = "Add '" & DataGridAttrSearch.Rows(e.RowIndex).Cells("AttrName").Value & "'"
             Me.AddAttributeToolStripMenuItem.Enabled = True
             Me.ToolStripButtonAddAttr.Enabled = True
 
