@@ -78,7 +78,7 @@ Partial Public Class FormMain
     Private Sub FormMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
 
-        ' Any exception from the prompt or the save is caught here and the form goes on closing.
+        ' Any exception from the prompt or the save is caught here, shown, and the form stays open.
         Try
             ' The save prompt appears only when the project has a name. An unnamed project closes
             ' without asking.
@@ -100,7 +100,8 @@ Partial Public Class FormMain
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
+            e.Cancel = True
         End Try
       
 
