@@ -241,8 +241,8 @@ Partial Public Class FormMain
                                 Dim rowIndex As Integer = DataGridAttrSearch.Rows.Add(1)
                                 Dim isRequired As Boolean = False
                                 Select Case requiredLevel
-                                    ' Both Required and Recommended set isRequired, and that value
-                                    ' is what goes into the isNullable column.
+                                    ' Both Required and Recommended set isRequired, and the inverse
+                                    ' of that value is what goes into the isNullable column.
                                     Case "SystemRequired", "Required"
                                         DataGridAttrSearch.Rows(rowIndex).Cells("attrName").Style.ForeColor = Color.Red
                                         isRequired = True
@@ -273,7 +273,7 @@ Partial Public Class FormMain
                                 ' DataSize holds maxValue. That is MaxLength for strings, MaxValue
                                 ' for Integer, Float and Decimal, and 0 for every other type.
                                 DataGridAttrSearch.Rows(rowIndex).Cells("DataSize").Value = maxValue
-                                DataGridAttrSearch.Rows(rowIndex).Cells("isNullable").Value = isRequired
+                                DataGridAttrSearch.Rows(rowIndex).Cells("isNullable").Value = Not isRequired
                                 If attributeMetadata1.Type = MsCrmMetadataService.AttributeType.PrimaryKey Then
                                     DataGridAttrSearch.Rows(rowIndex).Cells("attrName").Style.ForeColor = Color.DarkGray
                                 End If
