@@ -54,15 +54,14 @@ Partial Public Class FormMain
             ' "contact", lookup "account" takes this branch just as destination "account" would.
             entAttr.Attribute_Get(DataGridEntityAttr.Rows(myRowSearch).Cells("EntAttrName").Value.ToString, myDestinationEntity, HiddenMainObjectDirection.Text, myProject)
             entAttr.LookUpAttr = CStr(DataGridAttrSearch.Rows(myRow).Cells("attrName").Value)
+            DataGridEntityAttr.Rows(myRowSearch).Cells("EntAttrLookupAttribute").Value = DataGridAttrSearch.Rows(myRow).Cells("attrName").Value
 
-            ' The dialog reads the grid row, whose lookup attribute cell still holds the previous
-            ' value because it is written only after the dialog closes.
+            ' The dialog reads the grid row, whose lookup attribute cell already holds the new
+            ' value.
             FormLookup_Show(myRowSearch)
             ' Saved under the row's entity, which can differ from the main object used when a new
             ' attribute is added.
             entAttr.Attribute_Set(myDestinationEntity, myProject)
-
-            DataGridEntityAttr.Rows(myRowSearch).Cells("EntAttrLookupAttribute").Value = DataGridAttrSearch.Rows(myRow).Cells("attrName").Value
 
         Else
 
@@ -178,8 +177,9 @@ Partial Public Class FormMain
     End Sub
 
     ''' <summary>
-    ''' Each cell is read in its own Try so one empty cell does not skip the rest; a property whose
-    ''' cell is Nothing keeps the value set by the previous call.
+    ''' Each cell is read in its own Try so one empty cell does not skip the rest; a name or
+    ''' description cell that is Nothing keeps the value set by the previous call, the other
+    ''' cells give an empty string.
     ''' </summary>
     Private Sub FormLookup_Show(ByVal mySelectedAttrRow As Integer)
         'Entity and destination data
@@ -192,25 +192,25 @@ Partial Public Class FormMain
 
         End Try
         Try
-            FormLookup.LookupEntity = DataGridEntityAttr.Rows(mySelectedAttrRow).Cells("EntAttrLookupEntityName").Value.ToString
+            FormLookup.LookupEntity = Convert.ToString(DataGridEntityAttr.Rows(mySelectedAttrRow).Cells("EntAttrLookupEntityName").Value)
         Catch ex As Exception
 
         End Try
         'Lookup attributes
         Try
-            FormLookup.LookupAttributeName = DataGridEntityAttr.Rows(mySelectedAttrRow).Cells("EntAttrLookupAttribute").Value.ToString
+            FormLookup.LookupAttributeName = Convert.ToString(DataGridEntityAttr.Rows(mySelectedAttrRow).Cells("EntAttrLookupAttribute").Value)
         Catch ex As Exception
 
         End Try
         'Lookup Return attributes
         Try
-            FormLookup.ReturnAttributeName = DataGridEntityAttr.Rows(mySelectedAttrRow).Cells("EntAttrLookupReturnAttribute").Value.ToString
+            FormLookup.ReturnAttributeName = Convert.ToString(DataGridEntityAttr.Rows(mySelectedAttrRow).Cells("EntAttrLookupReturnAttribute").Value)
         Catch ex As Exception
 
         End Try
         'Source names
         Try
-            FormLookup.SourceAttributeName = DataGridEntityAttr.Rows(mySelectedAttrRow).Cells("EntAttrSourceName").Value.ToString
+            FormLookup.SourceAttributeName = Convert.ToString(DataGridEntityAttr.Rows(mySelectedAttrRow).Cells("EntAttrSourceName").Value)
         Catch ex As Exception
 
         End Try
