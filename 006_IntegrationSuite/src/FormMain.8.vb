@@ -342,7 +342,7 @@ Partial Public Class FormMain
 
 
                 ' This uses the same parenthesis-aware scan as getPKfieldsFromSql: nested commas
-                ' are masked and the column list ends at the top-level "from".
+                ' are masked and the column list ends at the top-level " from ".
                 For Each currentChar As Char In linkedEnappSql
 
                     Select Case currentChar
@@ -360,7 +360,7 @@ Partial Public Class FormMain
                                 linkedEnappSql = linkedEnappSql.Substring(0, position) & "QBX_COMMA" & linkedEnappSql.Substring(position + 1)
                                 position += 8
 
-                            ElseIf ParenthesisCounter = 0 And linkedEnappSql.Substring(position, 4).ToLower = "from" Then
+                            ElseIf ParenthesisCounter = 0 And position > 0 AndAlso linkedEnappSql.Substring(position - 1, 6).ToLower = " from " Then
                                 expSql = linkedEnappSql.Substring(7, position - 7)
                                 objFilter = linkedEnappSql.Substring(position + 4)
                                 objFilter = objFilter.Substring(objFilter.ToLower.IndexOf("where") + 6)
@@ -380,7 +380,7 @@ Partial Public Class FormMain
                 ' The first selected column is taken as the target modified-date attribute.
                 ComboTargetModDate.Text = splitText(0)
                 ComboSourceModDate.Text = HiddenSourceModDate.Text
-                ComboOppSyncObj.Text = HiddenOppSyncObj.Text
+                ComboOppSyncObj.Text = myEntity.OppSyncObj
 
                 objFilter = objFilter.Replace(", ", " ").Replace("'", "")
                 splitText = objFilter.Split(" ")
