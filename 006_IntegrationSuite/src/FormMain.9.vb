@@ -37,9 +37,9 @@ Partial Public Class FormMain
                         myTargetObjAttr = Me.getDataTableStructureBySQL(strSQL, myProject.getConnectionParameter(ShortDirection, "sql-server"), myProject.getConnectionParameter(ShortDirection, "Database"))
                     End If
                 Catch ex As Exception
-                    ' On failure the message is shown and the earlier myTargetObjAttr is still
-                    ' returned, so the caller may get the attributes of an entity loaded before.
+                    ' On failure the message is shown and an empty table is returned.
                     MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
+                    Return dtEntAttr
                 End Try
 
                 'return TARGET attributes to datatable
@@ -423,6 +423,8 @@ Partial Public Class FormMain
         Catch ex As Exception
             'Displays an exception message if necessary
             MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
+        Finally
+            If Not thisSubKey Is Nothing Then thisSubKey.Close()
         End Try
         'Returns the value of the designated key and value
         Return thisData
@@ -471,6 +473,8 @@ Partial Public Class FormMain
             'Displays an exception if necessary 
             MsgBox(exp.Message, MsgBoxStyle.Information, "Error")
             WriteToRegistry = False
+        Finally
+            If Not thisKey Is Nothing Then thisKey.Close()
         End Try
         Return True
     End Function
