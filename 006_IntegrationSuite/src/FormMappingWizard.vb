@@ -13,8 +13,7 @@ Public Class FormMappingWizard
     Private Sub TabControlMappingWizard_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControlMappingWizard.SelectedIndexChanged
         Dim thisTab As String
         ' Matched by the tab page Name, so renaming a tab in the designer silently drops its
-        ' instructions. The Rules and Attributes tabs have no case and keep the previous tab's
-        ' text.
+        ' instructions. The Rules and Attributes tabs have no case and show no instructions.
         thisTab = TabControlMappingWizard.SelectedTab.Name
         Select Case thisTab
 
@@ -24,6 +23,8 @@ Public Class FormMappingWizard
                 LblWizardSays.Text = "Tell me what data to recieve from your source system by adding a SQL query"
             Case "TCMW_CheckExistence"
                 LblWizardSays.Text = "I need to know how to determine if your objects allready exists in the target system"
+            Case Else
+                LblWizardSays.Text = ""
         End Select
     End Sub
 
