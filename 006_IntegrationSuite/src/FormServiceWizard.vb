@@ -179,9 +179,9 @@ Public Class FormServiceWizard
             'Copy the Service Application
             Dim serviceAppName As String = "ZalvoLio.exe"
             Dim serviceFile As String = path & serviceAppName
-            ' The service executable is copied with overwrite off. If it already exists in the
-            ' folder, this throws and the INI and batch files below are not written.
-            System.IO.File.Copy(Application.StartupPath & "\Service_Installer\ZalvoLio.exe", serviceFile, False)
+            ' The service executable is copied with overwrite on, so an existing copy in the
+            ' folder is replaced.
+            System.IO.File.Copy(Application.StartupPath & "\Service_Installer\ZalvoLio.exe", serviceFile, True)
             DeployStatus.Text += "Saving 'Zalnoza Integration Service' file: " & serviceFile & vbNewLine & vbNewLine
 
             'Create INI-file
@@ -242,6 +242,7 @@ Public Class FormServiceWizard
             DeployStatus.Text += "Saving mapping file: " & vbNewLine & path & FormMain.myProject.XmlFileName & vbNewLine & vbNewLine
             Return True
         Catch ex As Exception
+            DeployStatus.Text += ex.Message & vbNewLine
             Return False
         End Try
     End Function
