@@ -121,7 +121,8 @@ Public Class clsMappingProject
     Public Property ProjectTypeName() As String
         Get
             Try
-                myProjectTypeName = myTempXmlFile.Item("mappings").Item("settings").Item("project").Attributes("TypeName").InnerText
+                Dim myProjectNode As XmlNode = myTempXmlFile.Item("mappings").Item("settings").Item("project")
+                myProjectTypeName = If(myProjectNode.Attributes("typename"), myProjectNode.Attributes("TypeName")).InnerText
             Catch ex As Exception
             End Try
             Return myProjectTypeName
@@ -486,18 +487,18 @@ Public Class clsMappingProject
     End Function
     Public Function XmlFile_Save() As XmlDocument
         Try
-            ' Object assignment, so afterwards both fields refer to the same document. Later edits
-            ' to the working copy are visible through myXmlFile until XmlFile or XmlFile_Open
-            ' loads it from disk again.
-            myXmlFile = myTempXmlFile
+            ' Copies the working document, so afterwards the two fields are separate documents
+            ' with the same content. Loading myXmlFile from disk later leaves the working copy
+            ' alone.
+            myXmlFile = CType(myTempXmlFile.Clone(), XmlDocument)
             myXmlFile.Save(XmlFilePath & XmlFileName)
             myTempXmlFile.Save(XmlFilePath & TempXmlFileName)
             myProjectSaved = True
 
-            ' XmlFile_New sets myTempXmlFileOld to the current temp path, so for a new project the
-            ' temp copy written just above is removed here. After XmlFile_Open it is "" unless a
+            ' XmlFile_New sets myTempXmlFileOld to the current temp path, so for a new project it
+            ' names the temp copy written just above, which is kept. After XmlFile_Open it is "" unless a
             ' caller set TempXmlFileOld, and File.Exists("") is False.
-            If File.Exists(myTempXmlFileOld) Then
+            If File.Exists(myTempXmlFileOld) AndAlso Not myTempXmlFileOld = XmlFilePath & TempXmlFileName Then
                 File.Delete(myTempXmlFileOld)
             End If
         Catch ex As Exception
@@ -853,6 +854,7 @@ Public Class clsMappingProject
             Try
                 'try resetting
                 myEntityName = ""
+                myEntityPK = ""
                 myEntityAlias = ""
                 myEntityDescr = ""
                 mySourceSql = ""
@@ -1688,6 +1690,7 @@ Public Class clsMappingProject
                     myNode = sender.myTempXmlFile.Item("mappings").Item(Direction).Item(myObjectClass).ChildNodes.Item(myParentFound).Item("attributes")
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
+                    Return sender.myTempXmlFile
                 End Try
 
                 'check if attribute already exists
@@ -1710,6 +1713,10 @@ Public Class clsMappingProject
                         sender.setXmlNodeAttr(myNode.ChildNodes.Item(myPosition), "default", TargetDefault)
                         sender.setXmlNodeAttr(myNode.ChildNodes.Item(myPosition), "match", IsMatch)
                         sender.setXmlNodeAttr(myNode.ChildNodes.Item(myPosition), "mode", Mode)
+                        sender.setXmlNodeAttr(myNode.ChildNodes.Item(myPosition), "type", TargetType)
+                        sender.setXmlNodeAttr(myNode.ChildNodes.Item(myPosition), "size", TargetSize)
+                        sender.setXmlNodeAttr(myNode.ChildNodes.Item(myPosition), "description", TargetDescription)
+                        sender.setXmlNodeAttr(myNode.ChildNodes.Item(myPosition), "nullable", TargetNullable)
 
                         ' The lookup and source children must exist. If one is missing, these
                         ' calls write nothing to it and report no error.
@@ -1781,7 +1788,7 @@ Public Class clsMappingProject
             ''' </summary>
             Public Function Attribute_Delete(ByVal name As String, ByVal parent As String, ByVal direction As String, ByRef sender As clsMappingProject) As Boolean
                 Dim myNode As XmlNode = sender.myTempXmlFile.Item("mappings").Item(direction).Item(myObjectClass)
-                Dim myParentEntity As Integer = 0
+                Dim myParentEntity As Integer = -1
                 Try
                     For i = 0 To myNode.ChildNodes.Count - 1
                         If myNode.ChildNodes.Item(i).Attributes("name").Value = parent Then
@@ -1791,6 +1798,7 @@ Public Class clsMappingProject
                     myNode = sender.myTempXmlFile.Item("mappings").Item(direction).Item(myObjectClass).ChildNodes.Item(myParentEntity).Item("attributes")
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
+                    Return False
                 End Try
 
                 Dim myTemp As Integer = 0
