@@ -654,10 +654,11 @@ Partial Public Class FormMain
                         ' saved.
                         Entity_Set(HiddenMainObjectName.Text, HiddenMainObjectDirection.Text)
                     End If
-                    ' Never asks for a location, unlike SaveProject. Save errors are ignored
+                    ' Never asks for a location, unlike SaveProject. Save errors are shown
                     ' and the close continues.
                     myProject.XmlFile_Save()
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
                 End Try
 
             End If
