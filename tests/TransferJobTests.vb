@@ -168,6 +168,14 @@ Public Class TransferJobTests
     End Sub
 
     <Fact>
+    Public Sub AnExistenceCheckTheCrmCannotRunStopsTheJobInsteadOfInserting()
+        AddCustomer("job-1", "Ann Ltd", 1D)
+        EditMapping(Sub(doc As XmlDocument) doc.SelectSingleNode("//import//existencesql").InnerText = "select modifiedon, accountid from account where nosuchcolumn = '[source:custno]'")
+        Assert.Throws(Of Exception)(Sub() Run(clsXMLParser.ClassType.NoSync))
+        Assert.Empty(Accounts())
+    End Sub
+
+    <Fact>
     Public Sub ARowTheCrmRefusesIsLoggedWithItsValuesAndTheOthersGo()
         AddCustomer("job-1", New String("x"c, 161), 1D)
         AddCustomer("job-2", "Bob Ltd", 2D)
