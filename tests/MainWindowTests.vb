@@ -141,6 +141,9 @@ Public Class MainWindowTests
                     myForms.FormAttRules.OK_Button.PerformClick()
                 End Sub)
                 myMain.EditAttributeRulesToolStripMenuItem.PerformClick()
+                ' Opened again and closed as it loads: the rule stays as it was.
+                WhenShown(myForms.FormAttRules, Sub() myForms.FormAttRules.OK_Button.PerformClick())
+                myMain.EditAttributeRulesToolStripMenuItem.PerformClick()
                 SelectRow(myMain.DataGridEntityAttr, "EntAttrName", "parentcustomerid")
                 WhenShown(myForms.FormLookup, Sub()
                     myForms.FormLookup.ReturnAttr.Text = "accountid"
