@@ -64,7 +64,7 @@ Public Class FormBulkWizard
                 ' Sync mode applies only when ProjectTypeCode is 1 and the box is ticked. The
                 ' import side passes dsExt, which is Nothing until an export has finished in this
                 ' window.
-                If FormMain.myProject.ProjectTypeCode = 1 And SyncOn.CheckState = CheckState.Checked Then
+                If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration And SyncOn.CheckState = CheckState.Checked Then
                     myImport = New clsXMLClassHandler(clsXMLParser.ClassType.LEFT_SYNC, dsExt, dataFile, dataPath)
                     myImport.ISDEMOMODE = FormMain.ISDEMOMODE
                     myImport.StartTransferJob()
@@ -89,7 +89,7 @@ Public Class FormBulkWizard
         ElseIf direction = "export" Then
             Try
                 ' The export side passes dsMain, which both finish handlers set.
-                If FormMain.myProject.ProjectTypeCode = 1 And SyncOn.CheckState = CheckState.Checked Then
+                If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration And SyncOn.CheckState = CheckState.Checked Then
                     myExport = New clsXMLClassHandler(clsXMLParser.ClassType.RIGHT_SYNC, dsMain, dataFile, dataPath)
                     myExport.ISDEMOMODE = FormMain.ISDEMOMODE
                     myExport.StartTransferJob()
@@ -213,7 +213,7 @@ Public Class FormBulkWizard
     Private Sub FormBulkWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dsMain = Nothing
         dsExt = Nothing
-        If FormMain.myProject.ProjectTypeCode = 1 Then
+        If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration Then
             SyncGroupBox.Visible = True
             ' The 800 threshold shifts the layout only once. Reloading the form does not widen it
             ' by 250 again when the sync box is already shown, and does not narrow it twice when
@@ -246,7 +246,7 @@ Public Class FormBulkWizard
     End Sub
 
     Private Sub GetSyncDates()
-        If FormMain.myProject.ProjectTypeCode = 1 Then
+        If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration Then
             ' The project file is reloaded first so the dates shown are the values stored after
             ' the last transfer. An empty value falls back to the current time.
             FormMain.myProject.TempXmlFile_ReLoad()
@@ -266,7 +266,7 @@ Public Class FormBulkWizard
     ''' other from its current text.
     ''' </summary>
     Private Sub SetSyncDates()
-        If FormMain.myProject.ProjectTypeCode = 1 Then
+        If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration Then
             FormMain.myProject.setSystemParameter("lastsyncdate_main", ImpSyncDate.Text)
             FormMain.myProject.setSystemParameter("lastsyncdate_external", ExpSyncDate.Text)
             FormMain.myProject.XmlFile_Save()

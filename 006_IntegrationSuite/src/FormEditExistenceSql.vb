@@ -102,7 +102,7 @@ Public Class FormEditExistenceSql
             RelObjAttributeList = FormMain.getPKfieldsFromSql(RelObjSourceSql)
 
             Dim TempExistenceSql As String
-            If FormMain.myProject.ProjectTypeCode = 1 Then
+            If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration Then
                 'delta integration
                 Dim TempTargetModDate As String
                 TempTargetModDate = ComboTargetModDate.Text
@@ -132,7 +132,7 @@ Public Class FormEditExistenceSql
 
             ' Key fields are appended after the three fixed columns, only in delta projects with a
             ' source query.
-            If FormMain.myProject.ProjectTypeCode = 1 And Not String.IsNullOrEmpty(RelObjSourceSql) Then
+            If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration And Not String.IsNullOrEmpty(RelObjSourceSql) Then
                 Dim pkList As String = ""
                 For Each RelObjPkAttr As String In RelObjAttributeList
                     If Not String.IsNullOrEmpty(RelObjPkAttr) AndAlso RelObjPkAttr.ToLower().LastIndexOf("qbx_pk") > 0 Then
@@ -228,7 +228,7 @@ Public Class FormEditExistenceSql
 
 
         ' The form height shrinks when the sync settings are hidden.
-        If FormMain.myProject.ProjectTypeCode = 1 Then
+        If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration Then
             SyncGroupBox.Visible = True
             Me.Height = 475
         Else

@@ -52,7 +52,7 @@ Partial Public Class FormMain
 
             ' The custom attribute menu item shows only when both the value and
             ' myProject.ExtConnectionType equal 1. Any other value, such as 0 or 2, hides it.
-            If value = 1 And myProject.ExtConnectionType = 1 Then
+            If value = 1 And myProject.ExtConnectionType = clsExternalSystemConnector.ExternalSystem.Movex Then
 
                 Me.AddCustomAttributeToolStripMenuItem.Visible = True
 

@@ -181,7 +181,7 @@ Partial Public Class FormMain
         Dim Attribute As New entity.attribute
 
         Try
-            If myProject.ProjectTypeCode = 1 Then
+            If myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration Then
 
                 SyncGroupBox.Visible = True
 
@@ -323,7 +323,7 @@ Partial Public Class FormMain
         End If
 
 
-        If myProject.ProjectTypeCode = 1 Then
+        If myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration Then
 
             SyncGroupBox.Visible = True
 

@@ -74,7 +74,7 @@ Public Class FormNewExportMapping
         Me.Height = 310
         GroupBoxMWS16MI.Visible = False
         ' Both conditions are always evaluated, since And does not short-circuit.
-        If FormMain.ADAPTOR_MWS16MI = 1 And FormMain.myProject.ExtConnectionType = 1 Then
+        If FormMain.ADAPTOR_MWS16MI = 1 And FormMain.myProject.ExtConnectionType = clsExternalSystemConnector.ExternalSystem.Movex Then
             Me.Height = 530
             GroupBoxMWS16MI.Visible = True
         End If

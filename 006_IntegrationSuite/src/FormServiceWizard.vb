@@ -29,7 +29,7 @@ Public Class FormServiceWizard
     '----------------------------------------------------------------------
     Private Sub FormServiceWizard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DeployStatus.Text = ""
-        If FormMain.myProject.ProjectTypeCode = 1 Then
+        If FormMain.myProject.ProjectTypeCode = clsXMLParser.ProjectTypes.Integration Then
             SyncGroupBox.Visible = True
             ' The 800 pixel check makes the 250 pixel shift happen at most once per direction.
             ' Without it, repeated loads would keep moving the settings box.
@@ -166,7 +166,7 @@ Public Class FormServiceWizard
             DeployStatus.Text += "Saving service logics file: " & vbNewLine & path & "XMLFileHandler.dll" & vbNewLine & vbNewLine
 
             'Copy the external system client (if in use)
-            If FormMain.myProject.ExtConnectionType = 1 Then
+            If FormMain.myProject.ExtConnectionType = clsExternalSystemConnector.ExternalSystem.Movex Then
                 ' This client library is copied only when the external connection type is 1.
                 System.IO.File.Copy(Application.StartupPath & "\Interop.MWSFClient.dll", path & "Interop.MWSFClient.dll", True)
                 DeployStatus.Text += "Saving service logics file: " & vbNewLine & path & "Interop.MWSFClient.dll" & vbNewLine & vbNewLine

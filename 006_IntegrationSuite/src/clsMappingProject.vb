@@ -896,7 +896,7 @@ Public Class clsMappingProject
                             Try
                                 ' The adapter flag and connection type come from
                                 ' FormMain.myProject, not from sender.
-                                If FormMain.ADAPTOR_MWS16MI = 1 And FormMain.myProject.ExtConnectionType = 1 Then
+                                If FormMain.ADAPTOR_MWS16MI = 1 And FormMain.myProject.ExtConnectionType = clsExternalSystemConnector.ExternalSystem.Movex Then
                                     myMowex_InsertMethodName = myNode.ChildNodes(i).Item("entity_settings").Item("movex_ws").Attributes("insertmethodname").Value
                                     myMowex_InsertWsName = myNode.ChildNodes(i).Item("entity_settings").Item("movex_ws").Attributes("insertwsname").Value
                                     ' Update settings are read from the first child of
@@ -952,7 +952,7 @@ Public Class clsMappingProject
                     ' The sourcesql element is guaranteed by the setXmlNode call two lines above.
                     sender.setXmlNodeAttr(myNode.ChildNodes.Item(myPosition).Item("sourcesql"), "modified_date_field", SourceSqlModDate)
                     Try
-                        If FormMain.ADAPTOR_MWS16MI = 1 And FormMain.myProject.ExtConnectionType = 1 Then
+                        If FormMain.ADAPTOR_MWS16MI = 1 And FormMain.myProject.ExtConnectionType = clsExternalSystemConnector.ExternalSystem.Movex Then
                             ' Ensures entity_settings and movex_ws exist. The writes below assume
                             ' movex_ws is the first child of entity_settings.
                             sender.setXmlNode(myNode.ChildNodes.Item(myPosition), "entity_settings", "")
