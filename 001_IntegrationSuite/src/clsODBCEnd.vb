@@ -326,13 +326,13 @@ Public Class clsODBCEnd
     Private Function CheckEntityForExistance(ByVal dr As DataRow, ByVal cls As clsXMLClass, ByVal entity As clsEntity, ByRef dsSource As DataSet) As DataTable
         Dim cn As New Data.Odbc.OdbcConnection
         cn.ConnectionString = myODBC
-        Dim str_cunt_exist As String
-        str_cunt_exist = entity.CheckExistansSQL
-        str_cunt_exist = entity.ReplaceSourceVariables(str_cunt_exist, dr, dsSource)
+        Dim str_sql_exist As String
+        str_sql_exist = entity.CheckExistansSQL
+        str_sql_exist = entity.ReplaceSourceVariables(str_sql_exist, dr, dsSource)
         Dim entityTable As New DataTable
         Try
             cn.Open()
-            Dim cmd As New OdbcCommand(str_cunt_exist, cn)
+            Dim cmd As New OdbcCommand(str_sql_exist, cn)
             Dim da As New Odbc.OdbcDataAdapter(cmd)
             da.Fill(entityTable)
         Catch ex As Exception
