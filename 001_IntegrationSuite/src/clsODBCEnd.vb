@@ -482,7 +482,7 @@ Public Class clsODBCEnd
 
             For counter As Integer = 0 To SourceAttributeNames.Length - 1
                 Dim SourceColumnDataIsRequired As Boolean = ent.IsAttributeRequired(counter)
-                If SourceColumnDataIsRequired And IsNothing(dr(SourceAttributeNames(counter))) Then
+                If SourceColumnDataIsRequired And (IsNothing(dr(SourceAttributeNames(counter))) Or IsDBNull(dr(SourceAttributeNames(counter)))) Then
 
                     Dim th As New Exception("The attribute " & SourceAttributeNames(counter) & " (" & SourceColumnNames(counter) & ") must have a value!", New Exception("stop_execution"))
                     FoundNonMatch = True
@@ -519,7 +519,7 @@ Public Class clsODBCEnd
                         TypeisChar = False
                 End Select
                 Dim add_this_column As Boolean = False
-                If Not IsNothing(dr(SourceAttributeNames(counter))) Then
+                If Not IsNothing(dr(SourceAttributeNames(counter))) AndAlso Not IsDBNull(dr(SourceAttributeNames(counter))) Then
                     If Not IsDBNull(dr(SourceAttributeNames(counter))) Then
 
                         If dr(SourceAttributeNames(counter)) <> "" And dr(SourceAttributeNames(counter)) <> " " Then
@@ -545,7 +545,7 @@ Public Class clsODBCEnd
                                     If myDecimalFomat = "." Then
                                         tempval = Replace(tempval, ",", ".")
                                     Else
-                                        tempval = Replace(tempval, ".", ",")
+                                        tempval = "'" & Replace(tempval, ".", ",") & "'"
                                     End If
                                 End If
                                 sbValues.Append(tempval & ",")
@@ -573,7 +573,7 @@ Public Class clsODBCEnd
                                         If myDecimalFomat = "." Then
                                             tempval = Replace(tempval, ",", ".")
                                         Else
-                                            tempval = Replace(tempval, ".", ",")
+                                            tempval = "'" & Replace(tempval, ".", ",") & "'"
                                         End If
                                     End If
                                     sbValues.Append(tempval & ",")
@@ -603,7 +603,7 @@ Public Class clsODBCEnd
                                 If myDecimalFomat = "." Then
                                     tempval = Replace(tempval, ",", ".")
                                 Else
-                                    tempval = Replace(tempval, ".", ",")
+                                    tempval = "'" & Replace(tempval, ".", ",") & "'"
                                 End If
                             End If
                             sbValues.Append(tempval & ",")
@@ -650,7 +650,7 @@ Public Class clsODBCEnd
             For counter As Integer = 0 To SourceAttributeNames.Length - 1
 
                 Dim SourceColumnDataIsRequired As Boolean = ent.IsAttributeRequired(counter)
-                If SourceColumnDataIsRequired AndAlso IsNothing(dr(SourceAttributeNames(counter))) Then
+                If SourceColumnDataIsRequired AndAlso (IsNothing(dr(SourceAttributeNames(counter))) OrElse IsDBNull(dr(SourceAttributeNames(counter)))) Then
                     Dim th As New Exception("The attribute " & SourceAttributeNames(counter) & " (" & SourceColumnNames(counter) & ") must have a value!", New Exception("stop_execution"))
 
                     Throw th
@@ -712,7 +712,7 @@ Public Class clsODBCEnd
                                     If myDecimalFomat = "." Then
                                         tempval = Replace(tempval, ",", ".")
                                     Else
-                                        tempval = Replace(tempval, ".", ",")
+                                        tempval = "'" & Replace(tempval, ".", ",") & "'"
                                     End If
                                 End If
                                 sbColumns.Append(tempval & ",")
@@ -739,7 +739,7 @@ Public Class clsODBCEnd
                                     If myDecimalFomat = "." Then
                                         tempval = Replace(tempval, ",", ".")
                                     Else
-                                        tempval = Replace(tempval, ".", ",")
+                                        tempval = "'" & Replace(tempval, ".", ",") & "'"
                                     End If
 
                                 End If
@@ -769,7 +769,7 @@ Public Class clsODBCEnd
                                 If myDecimalFomat = "." Then
                                     tempval = Replace(tempval, ",", ".")
                                 Else
-                                    tempval = Replace(tempval, ".", ",")
+                                    tempval = "'" & Replace(tempval, ".", ",") & "'"
                                 End If
                             End If
                             sbColumns.Append(tempval & ",")
@@ -788,7 +788,7 @@ Public Class clsODBCEnd
             Dim tempArray() As String
             Dim selectwhere As String
             selectwhere = ent.CheckExistansSQL
-            tempArray = Split(selectwhere, "where")
+            tempArray = Split(selectwhere, "where", -1, CompareMethod.Text)
             Dim selectwhere2 As String = tempArray(1)
 
             sbValues.Append(selectwhere2)

@@ -86,8 +86,9 @@ Public Class clsEntity
         ''' <summary>
         ''' Attribute and returnAttribute are trimmed here, so neither may be Nothing.
         ''' </summary>
-        Friend Sub New(ByVal entity As String, ByVal attribute As String, ByVal returnAttribute As String)
+        Friend Sub New(ByVal lookupTable As String, ByVal entity As String, ByVal attribute As String, ByVal returnAttribute As String)
 
+            myLookupTable = lookupTable
             myEntity = entity
             myAttribute = attribute.Trim
             myReturnAttribute = returnAttribute.Trim

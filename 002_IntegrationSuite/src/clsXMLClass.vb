@@ -101,7 +101,7 @@ Public Class clsXMLClass
                             End If
                             att.SetLookup(New clsEntity.clsAttribute.LookupInfo(table, GetAttr(child, "entity"), GetAttr(child, "attribute"), _
                                 GetAttr(child, "lookup_type"), Val(GetAttr(child, "lookup_size")), GetAttr(child, "return_attribute"), Nothing, 0))
-                            LastEntity.AddLookup(New clsEntity.Lookup(GetAttr(child, "entity"), GetAttr(child, "attribute"), GetAttr(child, "return_attribute")))
+                            LastEntity.AddLookup(New clsEntity.Lookup(table, GetAttr(child, "entity"), GetAttr(child, "attribute"), GetAttr(child, "return_attribute")))
                         End If
                     Case "rules"
                         For Each rule As XmlNode In child.ChildNodes

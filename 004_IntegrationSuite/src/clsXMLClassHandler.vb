@@ -132,6 +132,7 @@ Public Class clsXMLClassHandler
             'Start the transfer!
 
             For Each cls In myClasses
+                Me.MyCurrentXmlClass = cls
 
                 ' Entities go out in the order from FixTransferOrder, so lookup targets are sent
                 ' before the entities that reference them.
@@ -1388,7 +1389,7 @@ Public Class clsXMLClassHandler
 
                 Next
             Catch ex As Exception
-
+                Throw New Exception("Could not create XMLClasses for " & myClassType.ToString & "." & Environment.NewLine & ex.Message, New Exception("stop_execution"))
 
             End Try
 
@@ -1512,9 +1513,9 @@ Public Class clsXMLClassHandler
 
 
         ' The first 7 characters are skipped, which assumes the query starts with "select ". The
-        ' select list ends at the first "from" found in any case.
-        afterSelect = sqlQuery.Substring(7, sqlQuery.ToLower.IndexOf("from") - 7)
-        beforeFrom = sqlQuery.Substring(sqlQuery.ToLower.IndexOf("from"))
+        ' select list ends at the first word "from" found in any case.
+        afterSelect = sqlQuery.Substring(7, Text.RegularExpressions.Regex.Match(sqlQuery, "\bfrom\b", Text.RegularExpressions.RegexOptions.IgnoreCase).Index - 7)
+        beforeFrom = sqlQuery.Substring(Text.RegularExpressions.Regex.Match(sqlQuery, "\bfrom\b", Text.RegularExpressions.RegexOptions.IgnoreCase).Index)
         tmpSubQ = afterSelect.Split(",")
         afterSelect = ""
         ' beforeFrom is reused as the result, a semicolon-terminated list of the select items that

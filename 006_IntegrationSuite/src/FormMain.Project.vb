@@ -82,7 +82,7 @@ Partial Public Class FormMain
                             '
                             ' mark lookups which has a specific relationship defined
                             '
-                            If myChildXmlNode.Name.ToString.ToLower = "lookup" And myChildXmlNode.Attributes("entity").Value.Trim <> "" Then
+                            If myChildXmlNode.Name.ToString.ToLower = "lookup" AndAlso myChildXmlNode.Attributes("entity").Value.Trim <> "" Then
                                 ' The lookup check runs for every attribute, so it overrides
                                 ' the "name" caption whatever the attribute order. A lookup
                                 ' without an "entity" attribute throws here, and the catch
@@ -186,7 +186,7 @@ Partial Public Class FormMain
         ' Project_Close has already run, so cancelling the dialog leaves no project open.
         If OpenFileDialogProject.ShowDialog = DialogResult.OK Then
             Try
-                OpenFileDialogProject.OpenFile()
+                OpenFileDialogProject.OpenFile().Close()
                 ' A load failure shows the full exception text and leaves the form in the
                 ' closed-project state.
                 myProject.XmlFile_Open(OpenFileDialogProject.FileName)
@@ -227,10 +227,11 @@ Partial Public Class FormMain
             Project_Initialize()
             MenuButtons_Enable()
 
-            If Not String.IsNullOrEmpty(objectName) Or String.IsNullOrEmpty(objectDir) Then
+            If Not String.IsNullOrEmpty(objectName) Or Not String.IsNullOrEmpty(objectDir) Then
                 Entity_Get(objectName, objectDir, reloadEntity, True)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
         End Try
     End Sub
 
@@ -255,6 +256,7 @@ Partial Public Class FormMain
             Project_Initialize()
             MenuButtons_Enable()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
         End Try
     End Sub
 
@@ -555,7 +557,7 @@ Partial Public Class FormMain
         Dim metadataServiceProxy As New MsCrmMetadataService.MetadataService()
         ' Calls the service as the signed-in Windows user.
         metadataServiceProxy.Credentials = System.Net.CredentialCache.DefaultCredentials
-        Dim attributeMetadata As MsCrmMetadataService.AttributeMetadata = metadataServiceProxy.RetrieveAttributeMetadata(entity, "ownershipcode")
+        Dim attributeMetadata As MsCrmMetadataService.AttributeMetadata = metadataServiceProxy.RetrieveAttributeMetadata(entity, schema)
 
         ' Throws InvalidCastException when the attribute is not a picklist. The list has
         ' already been cleared by then.

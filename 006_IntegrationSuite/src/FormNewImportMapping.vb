@@ -28,11 +28,11 @@ Partial Public Class FormNewImportMapping
         FormMain.DataGridEntityAttr.Rows.Clear()
 
         Try
-            ' This runs before the selection count check. With no selected row, Item(0) throws,
-            ' the error is ignored, and the dialog still returns OK.
+            ' This runs before the selection count check. With no selected row, Item(0) throws
+            ' and the dialog stays open.
             FormMain.Entity_Get(DataGridObjecs.SelectedRows.Item(0).Cells("objectName").Value, myDirection, False, True)
         Catch ex As Exception
-
+            Exit Sub
         End Try
 
         If DataGridObjecs.SelectedRows.Count = 1 Then
