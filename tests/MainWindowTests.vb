@@ -38,7 +38,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub NewProjectIsSavedItsConnectionsTestedAndItOpensAgain()
-        Assert.Equal({"Connection test for ""CRM"" successful!", "Connection test for ""ODBC"" successful!", _
+        Assert.Equal({"TabPageSettings|None", "Connection test for ""CRM"" successful!", "Connection test for ""ODBC"" successful!", _
                       "Do you want to save your project before you close it?", _
                       myFolder & "GuiProject.xml|GuiProject|Microsoft Dynamics CRM 4.0|ODBC"}, Run("project"))
     End Sub
@@ -48,7 +48,7 @@ Public Class MainWindowTests
     ''' </summary>
     <Fact>
     Public Sub MappingsEditedWithTheDialogsAreSavedAsTheHandlerReadsThem()
-        Assert.Equal({"account|businessunit|contact|systemuser", "birthdate|contactid|firstname|lastname|ownerid|parentcustomerid", "firstname|id|lastname", _
+        Assert.Equal({"account|businessunit|contact|systemuser", "still open", "birthdate|contactid|firstname|lastname|ownerid|parentcustomerid", "firstname|id|lastname", _
                       "The ""check existence in target"" conditions are not set for this object! This must be set before any bulk load operation are runned, or a service are deployed!"}, Run("mapping"))
         Dim handler As New clsXMLClassHandler(clsXMLParser.ClassType.NoSync, Nothing, "GuiMapping.xml", myFolder)
         handler.SetCurrentClass(handler.GetAllClasses()(0))
@@ -68,7 +68,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub BulkWizardImportsAndExportsTheProjectAndShowsTheErrorLog()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "gui_project.xml"), myFolder & "gui_project.xml")
-        Assert.Equal({"The import has finished!", "import|contact|2|0|2", "eventlog: ~$gui_project.xml.tmp.log", "The export has finished!", "export|gui_contact|2|0|2"}, Run("bulk"))
+        Assert.Equal({"source : firstname|source : lastname", "The import has finished!", "import|contact|2|0|2", "eventlog: ~$gui_project.xml.tmp.log", "The export has finished!", "export|gui_contact|2|0|2"}, Run("bulk"))
         Assert.Equal({"Anna|gui-Smith", "Bob|gui-Jones"}, TransferJobTests.Rows(cStore, "SELECT firstname, lastname FROM contact WHERE lastname LIKE 'gui-%' ORDER BY lastname DESC"))
         Assert.Equal({"Anna|gui-Smith", "Bob|gui-Jones"}, TransferJobTests.Rows(cExternal, "SELECT firstname, lastname FROM gui_contact ORDER BY lastname DESC"))
     End Sub
@@ -119,6 +119,7 @@ Public Class MainWindowTests
                 File.Delete(myMain.myProject.XmlFilePath & myMain.myProject.TempXmlFileName)
             Case "project"
                 NewProject(args(1) & "GuiProject.xml")
+                Console.WriteLine(myMain.TabControlMain.SelectedTab.Name & "|" & myMain.LblMainObjectName.Text)
                 ' WhoAmI and the metadata service's Discover, then the CRM database and the DSN.
                 myMain.BtnTestConnections.PerformClick()
                 myMain.OpenProjectToolStripMenuItem.PerformClick()
@@ -129,6 +130,10 @@ Public Class MainWindowTests
                 WhenShown(myForms.FormNewImportMapping, Sub()
                     Dim grid As DataGridView = myForms.FormNewImportMapping.DataGridObjecs
                     Console.WriteLine(String.Join("|", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("objectName").Value).OrderBy(Function(s) s)))
+                    ' OK with no object chosen keeps the dialog open.
+                    grid.ClearSelection()
+                    myForms.FormNewImportMapping.OK_Button.PerformClick()
+                    If myForms.FormNewImportMapping.Visible Then Console.WriteLine("still open")
                     grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("objectName").Value = "contact").Cells(0)
                     myForms.FormNewImportMapping.OK_Button.PerformClick()
                 End Sub)
@@ -170,6 +175,7 @@ Public Class MainWindowTests
             Case "bulk"
                 myFile = args(1) & "gui_project.xml"
                 myMain.OpenProjectToolStripMenuItem.PerformClick()
+                Console.WriteLine(String.Join("|", myMain.TreeViewMappings.Nodes.Find("source", True).Select(Function(n) n.Text).Distinct))
                 WhenShown(myForms.FormEvents, Sub()
                     If myForms.FormEvents.TextBoxLog.Text = File.ReadAllText(myForms.FormEvents.LblLogFile.Text) Then Console.WriteLine("eventlog: " & Path.GetFileName(myForms.FormEvents.LblLogFile.Text))
                     myForms.FormEvents.OK_Button.PerformClick()

@@ -141,19 +141,56 @@ Public Class TransferJobTests
     ''' </summary>
     <Fact>
     Public Sub LookupsResolveAgainstRecordsTheSameJobSentBefore()
-        Execute(cStore, "DELETE FROM contact WHERE lastname = 'Ann Ltd'")
-        EditMapping(Sub(doc As XmlDocument)
-                        Dim entities As XmlNode = doc.SelectSingleNode("//import/entities")
-                        Dim contact As XmlNode = entities.FirstChild.CloneNode(True)
-                        contact.Attributes("name").Value = "contact"
-                        contact("existencesql").InnerText = "select modifiedon, contactid, deletionstatecode from contact where lastname = '[source:custname]'"
-                        contact("attributes").InnerXml = "<target name=""lastname"" type=""String"" mode=""iu"" match=""True""><source name=""custname"" /></target>" & _
-                            "<target name=""parentcustomerid"" type=""Customer"" mode=""iu""><lookup entity=""account"" attribute=""accountnumber"" return_attribute=""accountid"" /><source name=""custno"" /></target>"
-                        entities.PrependChild(contact)
-                    End Sub)
+        EditMapping(Sub(doc As XmlDocument) doc.SelectSingleNode("//import/entities").PrependChild(Contact(doc)))
         AddCustomer("job-1", "Ann Ltd", 1D)
         Run(clsXMLParser.ClassType.NoSync)
-        Assert.Equal({"Ann Ltd|job-1"}, Rows(cStore, "SELECT c.lastname, a.accountnumber FROM contact c JOIN account a ON a.accountid = c.parentcustomerid WHERE a.accountnumber LIKE 'job-%'"))
+        Assert.Equal({"Ann Ltd|job-1"}, ContactsOfAccounts())
+    End Sub
+
+    ''' <summary>
+    ''' The contact in a class of its own ahead of the account's, its lookup finding an account
+    ''' already in the CRM.
+    ''' </summary>
+    <Fact>
+    Public Sub EachClassIsSentWithItsOwnEntities()
+        EditMapping(Sub(doc As XmlDocument)
+                        Dim contacts As XmlElement = doc.CreateElement("entities")
+                        contacts.SetAttribute("name", "contacts")
+                        contacts.AppendChild(Contact(doc))
+                        doc.SelectSingleNode("//import").PrependChild(contacts)
+                    End Sub)
+        AddAccount("job-1", "Ann Ltd", 1D)
+        AddCustomer("job-1", "Ann Ltd", 1D)
+        Run(clsXMLParser.ClassType.NoSync)
+        Assert.Equal({"Ann Ltd|job-1"}, ContactsOfAccounts())
+    End Sub
+
+    <Fact>
+    Public Sub AMappedEntityWithoutANameStopsTheJob()
+        EditMapping(Sub(doc As XmlDocument) doc.SelectSingleNode("//import//entity").Attributes.RemoveNamedItem("name"))
+        AddCustomer("job-1", "Ann Ltd", 1D)
+        Assert.Throws(Of Exception)(Sub() Run(clsXMLParser.ClassType.NoSync))
+    End Sub
+
+    <Fact>
+    Public Sub ExportUpdatesTheRowFoundByAnExistenceCheckWrittenInCapitals()
+        EditMapping(Sub(doc As XmlDocument) doc.SelectSingleNode("//export//existencesql").InnerText = "SELECT changed, id QBX_PK_ID FROM job_customer WHERE custno = '[source:accountnumber]'")
+        AddCustomer("job-1", "Old Ltd", 1D)
+        AddAccount("job-1", "Ann Ltd", 12.5D)
+        Run(clsXMLParser.ClassType.RIGHT)
+        Assert.Equal({"job-1|Ann Ltd|12.50"}, External())
+    End Sub
+
+    <Fact>
+    Public Sub ExportedNullsTakeTheirDefaultButANullKeyStopsTheInsert()
+        EditMapping(Sub(doc As XmlDocument) doc.SelectSingleNode("//export//target[@name='custname']").Attributes("default").Value = "(none)")
+        AddAccount("job-1", Nothing, 12.5D)
+        Run(clsXMLParser.ClassType.RIGHT)
+        Assert.Equal({"job-1|(none)|12.50"}, External())
+        EditMapping(Sub(doc As XmlDocument) doc.SelectSingleNode("//export//target[@name='custname']").Attributes("match").Value = "True")
+        AddAccount("job-2", Nothing, 2D)
+        Assert.Throws(Of Exception)(Sub() Run(clsXMLParser.ClassType.RIGHT))
+        Assert.Equal({"job-1|(none)|12.50"}, External())
     End Sub
 
     <Fact>
@@ -198,6 +235,23 @@ Public Class TransferJobTests
         Return finished
     End Function
 
+    ''' <summary>
+    ''' A contact entity whose parentcustomerid looks up the account by number.
+    ''' </summary>
+    Private Function Contact(ByVal doc As XmlDocument) As XmlNode
+        Execute(cStore, "DELETE FROM contact WHERE lastname = 'Ann Ltd'")
+        Dim entity As XmlNode = doc.SelectSingleNode("//import//entity").CloneNode(True)
+        entity.Attributes("name").Value = "contact"
+        entity("existencesql").InnerText = "select modifiedon, contactid, deletionstatecode from contact where lastname = '[source:custname]'"
+        entity("attributes").InnerXml = "<target name=""lastname"" type=""String"" mode=""iu"" match=""True""><source name=""custname"" /></target>" & _
+            "<target name=""parentcustomerid"" type=""Customer"" mode=""iu""><lookup entity=""account"" attribute=""accountnumber"" return_attribute=""accountid"" /><source name=""custno"" /></target>"
+        Return entity
+    End Function
+
+    Private Function ContactsOfAccounts() As String()
+        Return Rows(cStore, "SELECT c.lastname, a.accountnumber FROM contact c JOIN account a ON a.accountid = c.parentcustomerid WHERE a.accountnumber LIKE 'job-%'")
+    End Function
+
     Private Sub EditMapping(ByVal edit As Action(Of XmlDocument))
         Dim doc As New XmlDocument
         doc.Load(myFolder & "job_mapping.xml")
@@ -210,7 +264,7 @@ Public Class TransferJobTests
     End Function
 
     Private Sub AddAccount(ByVal number As String, ByVal name As String, ByVal credit As Decimal)
-        Execute(cStore, "INSERT INTO account (accountid, accountnumber, name, creditlimit, createdon, modifiedon, deletionstatecode) VALUES (gen_random_uuid(), ?, ?, ?, now(), now(), 0)", number, name, credit)
+        Execute(cStore, "INSERT INTO account (accountid, accountnumber, name, creditlimit, createdon, modifiedon, deletionstatecode) VALUES (gen_random_uuid(), ?, ?, ?, now(), now(), 0)", number, If(name, DBNull.Value), credit)
     End Sub
 
     Private Sub AddCustomer(ByVal number As String, ByVal name As String, ByVal credit As Decimal?)

@@ -54,6 +54,7 @@ Public Class XMLParserTests
         Assert.Equal("fullname", owner.LookupData.AttributeName)
         Assert.Equal("systemuserid", owner.LookupData.ReturnAttribute)
         Assert.Equal("systemuser", ent.GetLookupEntities()(0)(0))
+        Assert.Equal("systemuser", ent.GetLookupEntities()(2)(0))
     End Sub
 
     <Fact>
