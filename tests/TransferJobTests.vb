@@ -183,7 +183,11 @@ Public Class TransferJobTests
 
     <Fact>
     Public Sub ExportedNullsTakeTheirDefaultButANullKeyStopsTheInsert()
-        EditMapping(Sub(doc As XmlDocument) doc.SelectSingleNode("//export//target[@name='custname']").Attributes("default").Value = "(none)")
+        EditMapping(Sub(doc As XmlDocument)
+                        doc.SelectSingleNode("//export//target[@name='custname']").Attributes("default").Value = "(none)"
+                        ' An update-only attribute ahead of the others: each keeps its own default and key.
+                        doc.SelectSingleNode("//export//attributes").InnerXml = "<target name=""changed"" type=""varchar"" mode=""u"" match=""False"" default=""""><source name=""modifiedon"" /></target>" & doc.SelectSingleNode("//export//attributes").InnerXml
+                    End Sub)
         AddAccount("job-1", Nothing, 12.5D)
         Run(clsXMLParser.ClassType.RIGHT)
         Assert.Equal({"job-1|(none)|12.50"}, External())

@@ -280,7 +280,7 @@ Public Class clsODBCEnd
                         Dim counter As Integer = 0
                         For Each str_Column_Name As String In ent.GetAttributeNames("update")
 
-                            If Not IsDBNull(dr(str_Column_Name)) Then
+                            If dr.Table.Columns.Contains(str_Column_Name) AndAlso Not IsDBNull(dr(str_Column_Name)) Then
                                 If counter > 0 Then
                                     filter &= "AND "
                                 End If
@@ -481,7 +481,7 @@ Public Class clsODBCEnd
             sbValues.Append(" VALUES (")
 
             For counter As Integer = 0 To SourceAttributeNames.Length - 1
-                Dim SourceColumnDataIsRequired As Boolean = ent.IsAttributeRequired(counter)
+                Dim SourceColumnDataIsRequired As Boolean = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute).Required
                 If SourceColumnDataIsRequired And (IsNothing(dr(SourceAttributeNames(counter))) Or IsDBNull(dr(SourceAttributeNames(counter)))) Then
 
                     Dim th As New Exception("The attribute " & SourceAttributeNames(counter) & " (" & SourceColumnNames(counter) & ") must have a value!", New Exception("stop_execution"))
@@ -490,7 +490,7 @@ Public Class clsODBCEnd
                 End If
 
                 Dim DefaultValues As String
-                DefaultValues = ent.GetAttributeDefaultValue(counter)
+                DefaultValues = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute).DefaultValue
                 Dim TypeisChar As Boolean = True
                 Select Case attributesDataType(counter).ToLower
                     Case "bigint"
@@ -649,7 +649,7 @@ Public Class clsODBCEnd
 
             For counter As Integer = 0 To SourceAttributeNames.Length - 1
 
-                Dim SourceColumnDataIsRequired As Boolean = ent.IsAttributeRequired(counter)
+                Dim SourceColumnDataIsRequired As Boolean = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute).Required
                 If SourceColumnDataIsRequired AndAlso (IsNothing(dr(SourceAttributeNames(counter))) OrElse IsDBNull(dr(SourceAttributeNames(counter)))) Then
                     Dim th As New Exception("The attribute " & SourceAttributeNames(counter) & " (" & SourceColumnNames(counter) & ") must have a value!", New Exception("stop_execution"))
 
@@ -657,7 +657,7 @@ Public Class clsODBCEnd
                 End If
 
                 Dim DefaultValues As String
-                DefaultValues = ent.GetAttributeDefaultValue(counter).Trim
+                DefaultValues = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute).DefaultValue.Trim
                 Dim TypeisChar As Boolean = True
                 Select Case attributesDataType(counter).ToLower
                     Case "bigint"
