@@ -481,7 +481,8 @@ Public Class clsODBCEnd
             sbValues.Append(" VALUES (")
 
             For counter As Integer = 0 To SourceAttributeNames.Length - 1
-                Dim SourceColumnDataIsRequired As Boolean = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute).Required
+                Dim target As clsEntity.clsTargetAttribute = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute)
+                Dim SourceColumnDataIsRequired As Boolean = target.Required
                 If SourceColumnDataIsRequired And (IsNothing(dr(SourceAttributeNames(counter))) Or IsDBNull(dr(SourceAttributeNames(counter)))) Then
 
                     Dim th As New Exception("The attribute " & SourceAttributeNames(counter) & " (" & SourceColumnNames(counter) & ") must have a value!", New Exception("stop_execution"))
@@ -490,7 +491,7 @@ Public Class clsODBCEnd
                 End If
 
                 Dim DefaultValues As String
-                DefaultValues = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute).DefaultValue
+                DefaultValues = target.DefaultValue
                 Dim TypeisChar As Boolean = True
                 Select Case attributesDataType(counter).ToLower
                     Case "bigint"
@@ -649,7 +650,8 @@ Public Class clsODBCEnd
 
             For counter As Integer = 0 To SourceAttributeNames.Length - 1
 
-                Dim SourceColumnDataIsRequired As Boolean = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute).Required
+                Dim target As clsEntity.clsTargetAttribute = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute)
+                Dim SourceColumnDataIsRequired As Boolean = target.Required
                 If SourceColumnDataIsRequired AndAlso (IsNothing(dr(SourceAttributeNames(counter))) OrElse IsDBNull(dr(SourceAttributeNames(counter)))) Then
                     Dim th As New Exception("The attribute " & SourceAttributeNames(counter) & " (" & SourceColumnNames(counter) & ") must have a value!", New Exception("stop_execution"))
 
@@ -657,7 +659,7 @@ Public Class clsODBCEnd
                 End If
 
                 Dim DefaultValues As String
-                DefaultValues = DirectCast(ent.GetAttribut(SourceAttributeNames(counter)), clsEntity.clsTargetAttribute).DefaultValue.Trim
+                DefaultValues = target.DefaultValue.Trim
                 Dim TypeisChar As Boolean = True
                 Select Case attributesDataType(counter).ToLower
                     Case "bigint"

@@ -1514,8 +1514,9 @@ Public Class clsXMLClassHandler
 
         ' The first 7 characters are skipped, which assumes the query starts with "select ". The
         ' select list ends at the first word "from" found in any case.
-        afterSelect = sqlQuery.Substring(7, Text.RegularExpressions.Regex.Match(sqlQuery, "\bfrom\b", Text.RegularExpressions.RegexOptions.IgnoreCase).Index - 7)
-        beforeFrom = sqlQuery.Substring(Text.RegularExpressions.Regex.Match(sqlQuery, "\bfrom\b", Text.RegularExpressions.RegexOptions.IgnoreCase).Index)
+        Dim fromIndex As Integer = Text.RegularExpressions.Regex.Match(sqlQuery, "\bfrom\b", Text.RegularExpressions.RegexOptions.IgnoreCase).Index
+        afterSelect = sqlQuery.Substring(7, fromIndex - 7)
+        beforeFrom = sqlQuery.Substring(fromIndex)
         tmpSubQ = afterSelect.Split(",")
         afterSelect = ""
         ' beforeFrom is reused as the result, a semicolon-terminated list of the select items that

@@ -39,7 +39,7 @@ Partial Public Class FormMain
                         ' below keeps position on the next original character.
                         sqlQuery = sqlQuery.Substring(0, position) & "QBX_COMMA" & sqlQuery.Substring(position + 1)
                         position += 8
-                    ElseIf ParenthesisCounter = 0 And sqlQuery.Substring(position, 4).ToLower = "from" And New System.Text.RegularExpressions.Regex("\G\bfrom\b", System.Text.RegularExpressions.RegexOptions.IgnoreCase).IsMatch(sqlQuery, position) Then
+                    ElseIf ParenthesisCounter = 0 And sqlQuery.Substring(position, 4).ToLower = "from" AndAlso New System.Text.RegularExpressions.Regex("\G\bfrom\b", System.Text.RegularExpressions.RegexOptions.IgnoreCase).IsMatch(sqlQuery, position) Then
                         ' The column list is the text between the first seven characters and the
                         ' top-level word "from".
                         sqlSelectPart = sqlQuery.Substring(7, position - 7)
